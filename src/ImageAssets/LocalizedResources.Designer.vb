@@ -1,0 +1,39 @@
+Imports SMS
+Namespace Global.ImageAssets
+<Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Resources.Tools.StronglyTypedResourceBuilder", "4.0.0.0"), _
+ Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
+ Global.Microsoft.VisualBasic.HideModuleNameAttribute()> _
+Friend Module LocalizedResources
+
+    Private resourceMan As Global.System.Resources.ResourceManager
+
+    Private resourceCulture As Global.System.Globalization.CultureInfo
+
+    <Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)> _
+    Friend ReadOnly Property ResourceStore() As Global.System.Resources.ResourceManager
+        Get
+            If ReferenceEquals(resourceMan, Nothing) Then
+                Dim temp As Global.System.Resources.ResourceManager = New Global.System.Resources.ResourceManager(ResourceStrings.ResourceStrings.fZh1ZVmdD2(254658), GetType(LocalizedResources).Assembly)
+                resourceMan = temp
+            End If
+            Return resourceMan
+        End Get
+    End Property
+
+    <Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)> _
+    Friend Property Culture() As Global.System.Globalization.CultureInfo
+        Get
+            Return resourceCulture
+        End Get
+        Set(ByVal value As Global.System.Globalization.CultureInfo)
+            resourceCulture = value
+        End Set
+    End Property
+
+    Friend ReadOnly Property LoadBitmap() As System.Drawing.Bitmap
+        Get
+            Return CType(ResourceStore.GetObject(ResourceStrings.ResourceStrings.fZh1ZVmdD2(254688), resourceCulture), System.Drawing.Bitmap)
+        End Get
+    End Property
+End Module
+End Namespace

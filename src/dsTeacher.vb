@@ -1,0 +1,2 @@
+Partial Class dsTeacher
+End Class

@@ -1,0 +1,511 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmTeacher
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+    Private WithEvents label1 As System.Windows.Forms.Label
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.label1 = New System.Windows.Forms.Label()
+        Me.GroupBox3 = New System.Windows.Forms.GroupBox()
+        Me.TableLayoutPanel1 = New System.Windows.Forms.TableLayoutPanel()
+        Me.btnAdd = New System.Windows.Forms.Button()
+        Me.btnEdit = New System.Windows.Forms.Button()
+        Me.btnDelete = New System.Windows.Forms.Button()
+        Me.btnCancel = New System.Windows.Forms.Button()
+        Me.btnSave = New System.Windows.Forms.Button()
+        Me.btnClear = New System.Windows.Forms.Button()
+        Me.btnLoad = New System.Windows.Forms.Button()
+        Me.btnClose = New System.Windows.Forms.Button()
+        Me.GroupBox2 = New System.Windows.Forms.GroupBox()
+        Me.grdTeacher = New System.Windows.Forms.DataGridView()
+        Me.TeacherIDDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.TeacherNameDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.PhoneNoDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.EmailDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.AddressDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.CourseIDDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.CourseNameDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DsTeacher1 = New dsTeacher()
+        Me.GroupBox1 = New System.Windows.Forms.GroupBox()
+        Me.txtCourseID = New System.Windows.Forms.TextBox()
+        Me.Label2 = New System.Windows.Forms.Label()
+        Me.txtAddress = New System.Windows.Forms.TextBox()
+        Me.Label11 = New System.Windows.Forms.Label()
+        Me.Label10 = New System.Windows.Forms.Label()
+        Me.Label9 = New System.Windows.Forms.Label()
+        Me.Label8 = New System.Windows.Forms.Label()
+        Me.Label7 = New System.Windows.Forms.Label()
+        Me.Label5 = New System.Windows.Forms.Label()
+        Me.txtCourseName = New System.Windows.Forms.TextBox()
+        Me.txtEmail = New System.Windows.Forms.TextBox()
+        Me.txtPhoneNo = New System.Windows.Forms.TextBox()
+        Me.txtTeacherName = New System.Windows.Forms.TextBox()
+        Me.lblTeacherID = New System.Windows.Forms.Label()
+        Me.GroupBox3.SuspendLayout()
+        Me.TableLayoutPanel1.SuspendLayout()
+        Me.GroupBox2.SuspendLayout()
+        CType(Me.grdTeacher, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DsTeacher1, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.GroupBox1.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'label1
+        '
+        Me.label1.BackColor = System.Drawing.Color.White
+        Me.label1.Dock = System.Windows.Forms.DockStyle.Top
+        Me.label1.Font = New System.Drawing.Font("Tahoma", 14.25!, CType((System.Drawing.FontStyle.Bold Or System.Drawing.FontStyle.Italic), System.Drawing.FontStyle), System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.label1.ForeColor = System.Drawing.Color.Blue
+        Me.label1.Location = New System.Drawing.Point(0, 0)
+        Me.label1.Name = "label1"
+        Me.label1.Size = New System.Drawing.Size(920, 23)
+        Me.label1.TabIndex = 8
+        Me.label1.Text = "STUDENT MANAGEMENT"
+        Me.label1.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
+        '
+        'GroupBox3
+        '
+        Me.GroupBox3.Controls.Add(Me.TableLayoutPanel1)
+        Me.GroupBox3.Location = New System.Drawing.Point(6, 333)
+        Me.GroupBox3.Name = "GroupBox3"
+        Me.GroupBox3.Size = New System.Drawing.Size(907, 59)
+        Me.GroupBox3.TabIndex = 13
+        Me.GroupBox3.TabStop = False
+        '
+        'TableLayoutPanel1
+        '
+        Me.TableLayoutPanel1.ColumnCount = 8
+        Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 12.5!))
+        Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 12.5!))
+        Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 12.5!))
+        Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 12.5!))
+        Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 12.5!))
+        Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 12.5!))
+        Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 12.5!))
+        Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 12.5!))
+        Me.TableLayoutPanel1.Controls.Add(Me.btnAdd, 0, 0)
+        Me.TableLayoutPanel1.Controls.Add(Me.btnEdit, 1, 0)
+        Me.TableLayoutPanel1.Controls.Add(Me.btnDelete, 2, 0)
+        Me.TableLayoutPanel1.Controls.Add(Me.btnCancel, 3, 0)
+        Me.TableLayoutPanel1.Controls.Add(Me.btnSave, 4, 0)
+        Me.TableLayoutPanel1.Controls.Add(Me.btnClear, 5, 0)
+        Me.TableLayoutPanel1.Controls.Add(Me.btnLoad, 6, 0)
+        Me.TableLayoutPanel1.Controls.Add(Me.btnClose, 7, 0)
+        Me.TableLayoutPanel1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.TableLayoutPanel1.Location = New System.Drawing.Point(3, 18)
+        Me.TableLayoutPanel1.Name = "TableLayoutPanel1"
+        Me.TableLayoutPanel1.RowCount = 1
+        Me.TableLayoutPanel1.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
+        Me.TableLayoutPanel1.Size = New System.Drawing.Size(901, 38)
+        Me.TableLayoutPanel1.TabIndex = 0
+        '
+        'btnAdd
+        '
+        Me.btnAdd.BackColor = System.Drawing.Color.White
+        Me.btnAdd.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnAdd.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.btnAdd.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnAdd.ForeColor = System.Drawing.Color.Blue
+        Me.btnAdd.Location = New System.Drawing.Point(3, 3)
+        Me.btnAdd.Name = "btnAdd"
+        Me.btnAdd.Size = New System.Drawing.Size(106, 32)
+        Me.btnAdd.TabIndex = 0
+        Me.btnAdd.Text = "A&DD"
+        Me.btnAdd.UseVisualStyleBackColor = False
+        '
+        'btnEdit
+        '
+        Me.btnEdit.BackColor = System.Drawing.Color.White
+        Me.btnEdit.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnEdit.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.btnEdit.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnEdit.ForeColor = System.Drawing.Color.Blue
+        Me.btnEdit.Location = New System.Drawing.Point(115, 3)
+        Me.btnEdit.Name = "btnEdit"
+        Me.btnEdit.Size = New System.Drawing.Size(106, 32)
+        Me.btnEdit.TabIndex = 1
+        Me.btnEdit.Text = "&EDIT"
+        Me.btnEdit.UseVisualStyleBackColor = False
+        '
+        'btnDelete
+        '
+        Me.btnDelete.BackColor = System.Drawing.Color.White
+        Me.btnDelete.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnDelete.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.btnDelete.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnDelete.ForeColor = System.Drawing.Color.Blue
+        Me.btnDelete.Location = New System.Drawing.Point(227, 3)
+        Me.btnDelete.Name = "btnDelete"
+        Me.btnDelete.Size = New System.Drawing.Size(106, 32)
+        Me.btnDelete.TabIndex = 2
+        Me.btnDelete.Text = "&DELETE"
+        Me.btnDelete.UseVisualStyleBackColor = False
+        '
+        'btnCancel
+        '
+        Me.btnCancel.BackColor = System.Drawing.Color.White
+        Me.btnCancel.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnCancel.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.btnCancel.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnCancel.ForeColor = System.Drawing.Color.Blue
+        Me.btnCancel.Location = New System.Drawing.Point(339, 3)
+        Me.btnCancel.Name = "btnCancel"
+        Me.btnCancel.Size = New System.Drawing.Size(106, 32)
+        Me.btnCancel.TabIndex = 3
+        Me.btnCancel.Text = "&CANCEL"
+        Me.btnCancel.UseVisualStyleBackColor = False
+        '
+        'btnSave
+        '
+        Me.btnSave.BackColor = System.Drawing.Color.White
+        Me.btnSave.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnSave.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.btnSave.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnSave.ForeColor = System.Drawing.Color.Blue
+        Me.btnSave.Location = New System.Drawing.Point(451, 3)
+        Me.btnSave.Name = "btnSave"
+        Me.btnSave.Size = New System.Drawing.Size(106, 32)
+        Me.btnSave.TabIndex = 4
+        Me.btnSave.Text = "S&AVE"
+        Me.btnSave.UseVisualStyleBackColor = False
+        '
+        'btnClear
+        '
+        Me.btnClear.BackColor = System.Drawing.Color.White
+        Me.btnClear.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnClear.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.btnClear.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnClear.ForeColor = System.Drawing.Color.Blue
+        Me.btnClear.Location = New System.Drawing.Point(563, 3)
+        Me.btnClear.Name = "btnClear"
+        Me.btnClear.Size = New System.Drawing.Size(106, 32)
+        Me.btnClear.TabIndex = 5
+        Me.btnClear.Text = "&CLEAR"
+        Me.btnClear.UseVisualStyleBackColor = False
+        '
+        'btnLoad
+        '
+        Me.btnLoad.BackColor = System.Drawing.Color.White
+        Me.btnLoad.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnLoad.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.btnLoad.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnLoad.ForeColor = System.Drawing.Color.Blue
+        Me.btnLoad.Location = New System.Drawing.Point(675, 3)
+        Me.btnLoad.Name = "btnLoad"
+        Me.btnLoad.Size = New System.Drawing.Size(106, 32)
+        Me.btnLoad.TabIndex = 6
+        Me.btnLoad.Text = "&LOAD"
+        Me.btnLoad.UseVisualStyleBackColor = False
+        '
+        'btnClose
+        '
+        Me.btnClose.BackColor = System.Drawing.Color.White
+        Me.btnClose.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnClose.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.btnClose.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnClose.ForeColor = System.Drawing.Color.Blue
+        Me.btnClose.Location = New System.Drawing.Point(787, 3)
+        Me.btnClose.Name = "btnClose"
+        Me.btnClose.Size = New System.Drawing.Size(111, 32)
+        Me.btnClose.TabIndex = 7
+        Me.btnClose.Text = "&CLOSE"
+        Me.btnClose.UseVisualStyleBackColor = False
+        '
+        'GroupBox2
+        '
+        Me.GroupBox2.Controls.Add(Me.grdTeacher)
+        Me.GroupBox2.Location = New System.Drawing.Point(427, 30)
+        Me.GroupBox2.Name = "GroupBox2"
+        Me.GroupBox2.Size = New System.Drawing.Size(486, 298)
+        Me.GroupBox2.TabIndex = 12
+        Me.GroupBox2.TabStop = False
+        Me.GroupBox2.Text = ""
+        '
+        'grdTeacher
+        '
+        Me.grdTeacher.AutoGenerateColumns = False
+        Me.grdTeacher.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.grdTeacher.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.TeacherIDDataGridViewTextBoxColumn, Me.TeacherNameDataGridViewTextBoxColumn, Me.PhoneNoDataGridViewTextBoxColumn, Me.EmailDataGridViewTextBoxColumn, Me.AddressDataGridViewTextBoxColumn, Me.CourseIDDataGridViewTextBoxColumn, Me.CourseNameDataGridViewTextBoxColumn})
+        Me.grdTeacher.DataMember = "tblTeacher"
+        Me.grdTeacher.DataSource = Me.DsTeacher1
+        Me.grdTeacher.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.grdTeacher.Location = New System.Drawing.Point(3, 18)
+        Me.grdTeacher.Name = "grdTeacher"
+        Me.grdTeacher.Size = New System.Drawing.Size(480, 277)
+        Me.grdTeacher.TabIndex = 0
+        '
+        'TeacherIDDataGridViewTextBoxColumn
+        '
+        Me.TeacherIDDataGridViewTextBoxColumn.DataPropertyName = "TeacherID"
+        Me.TeacherIDDataGridViewTextBoxColumn.HeaderText = "TEACHER ID"
+        Me.TeacherIDDataGridViewTextBoxColumn.Name = "TeacherIDDataGridViewTextBoxColumn"
+        Me.TeacherIDDataGridViewTextBoxColumn.ReadOnly = True
+        Me.TeacherIDDataGridViewTextBoxColumn.Width = 120
+        '
+        'TeacherNameDataGridViewTextBoxColumn
+        '
+        Me.TeacherNameDataGridViewTextBoxColumn.DataPropertyName = "Name"
+        Me.TeacherNameDataGridViewTextBoxColumn.HeaderText = "TEACHER NAME"
+        Me.TeacherNameDataGridViewTextBoxColumn.Name = "TeacherNameDataGridViewTextBoxColumn"
+        Me.TeacherNameDataGridViewTextBoxColumn.Width = 150
+        '
+        'PhoneNoDataGridViewTextBoxColumn
+        '
+        Me.PhoneNoDataGridViewTextBoxColumn.DataPropertyName = "PhoneNo"
+        Me.PhoneNoDataGridViewTextBoxColumn.HeaderText = "PHONE NO"
+        Me.PhoneNoDataGridViewTextBoxColumn.Name = "PhoneNoDataGridViewTextBoxColumn"
+        Me.PhoneNoDataGridViewTextBoxColumn.Width = 120
+        '
+        'EmailDataGridViewTextBoxColumn
+        '
+        Me.EmailDataGridViewTextBoxColumn.DataPropertyName = "EMAIL"
+        Me.EmailDataGridViewTextBoxColumn.HeaderText = "EMAIL"
+        Me.EmailDataGridViewTextBoxColumn.Name = "EmailDataGridViewTextBoxColumn"
+        '
+        'AddressDataGridViewTextBoxColumn
+        '
+        Me.AddressDataGridViewTextBoxColumn.DataPropertyName = "ADDRESS"
+        Me.AddressDataGridViewTextBoxColumn.HeaderText = "ADDRESS"
+        Me.AddressDataGridViewTextBoxColumn.Name = "AddressDataGridViewTextBoxColumn"
+        '
+        'CourseIDDataGridViewTextBoxColumn
+        '
+        Me.CourseIDDataGridViewTextBoxColumn.DataPropertyName = "CourseID"
+        Me.CourseIDDataGridViewTextBoxColumn.HeaderText = "COURSE ID"
+        Me.CourseIDDataGridViewTextBoxColumn.Name = "CourseIDDataGridViewTextBoxColumn"
+        Me.CourseIDDataGridViewTextBoxColumn.Width = 120
+        '
+        'CourseNameDataGridViewTextBoxColumn
+        '
+        Me.CourseNameDataGridViewTextBoxColumn.DataPropertyName = "CourseName"
+        Me.CourseNameDataGridViewTextBoxColumn.HeaderText = "COURSE NAME"
+        Me.CourseNameDataGridViewTextBoxColumn.Name = "CourseNameDataGridViewTextBoxColumn"
+        Me.CourseNameDataGridViewTextBoxColumn.Width = 150
+        '
+        'DsTeacher1
+        '
+        Me.DsTeacher1.DataSetName = "dsTeacher"
+        Me.DsTeacher1.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'GroupBox1
+        '
+        Me.GroupBox1.Controls.Add(Me.txtCourseID)
+        Me.GroupBox1.Controls.Add(Me.Label2)
+        Me.GroupBox1.Controls.Add(Me.txtAddress)
+        Me.GroupBox1.Controls.Add(Me.Label11)
+        Me.GroupBox1.Controls.Add(Me.Label10)
+        Me.GroupBox1.Controls.Add(Me.Label9)
+        Me.GroupBox1.Controls.Add(Me.Label8)
+        Me.GroupBox1.Controls.Add(Me.Label7)
+        Me.GroupBox1.Controls.Add(Me.Label5)
+        Me.GroupBox1.Controls.Add(Me.txtCourseName)
+        Me.GroupBox1.Controls.Add(Me.txtEmail)
+        Me.GroupBox1.Controls.Add(Me.txtPhoneNo)
+        Me.GroupBox1.Controls.Add(Me.txtTeacherName)
+        Me.GroupBox1.Controls.Add(Me.lblTeacherID)
+        Me.GroupBox1.Location = New System.Drawing.Point(6, 30)
+        Me.GroupBox1.Name = "GroupBox1"
+        Me.GroupBox1.Size = New System.Drawing.Size(415, 298)
+        Me.GroupBox1.TabIndex = 11
+        Me.GroupBox1.TabStop = False
+        Me.GroupBox1.Text = ""
+        '
+        'txtCourseID
+        '
+        Me.txtCourseID.Location = New System.Drawing.Point(144, 228)
+        Me.txtCourseID.Name = "txtCourseID"
+        Me.txtCourseID.Size = New System.Drawing.Size(80, 22)
+        Me.txtCourseID.TabIndex = 22
+        '
+        'Label2
+        '
+        Me.Label2.AutoSize = True
+        Me.Label2.ForeColor = System.Drawing.Color.White
+        Me.Label2.Location = New System.Drawing.Point(10, 159)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(59, 16)
+        Me.Label2.TabIndex = 21
+        Me.Label2.Text = "ADDRESS"
+        '
+        'txtAddress
+        '
+        Me.txtAddress.Location = New System.Drawing.Point(144, 156)
+        Me.txtAddress.Multiline = True
+        Me.txtAddress.Name = "txtAddress"
+        Me.txtAddress.Size = New System.Drawing.Size(260, 63)
+        Me.txtAddress.TabIndex = 20
+        '
+        'Label11
+        '
+        Me.Label11.AutoSize = True
+        Me.Label11.ForeColor = System.Drawing.Color.White
+        Me.Label11.Location = New System.Drawing.Point(10, 264)
+        Me.Label11.Name = "Label11"
+        Me.Label11.Size = New System.Drawing.Size(91, 16)
+        Me.Label11.TabIndex = 19
+        Me.Label11.Text = "COURSE NAME"
+        '
+        'Label10
+        '
+        Me.Label10.AutoSize = True
+        Me.Label10.ForeColor = System.Drawing.Color.White
+        Me.Label10.Location = New System.Drawing.Point(10, 231)
+        Me.Label10.Name = "Label10"
+        Me.Label10.Size = New System.Drawing.Size(64, 16)
+        Me.Label10.TabIndex = 18
+        Me.Label10.Text = "CourseID"
+        '
+        'Label9
+        '
+        Me.Label9.AutoSize = True
+        Me.Label9.ForeColor = System.Drawing.Color.White
+        Me.Label9.Location = New System.Drawing.Point(10, 127)
+        Me.Label9.Name = "Label9"
+        Me.Label9.Size = New System.Drawing.Size(42, 16)
+        Me.Label9.TabIndex = 17
+        Me.Label9.Text = "EMAIL"
+        '
+        'Label8
+        '
+        Me.Label8.AutoSize = True
+        Me.Label8.ForeColor = System.Drawing.Color.White
+        Me.Label8.Location = New System.Drawing.Point(10, 94)
+        Me.Label8.Name = "Label8"
+        Me.Label8.Size = New System.Drawing.Size(68, 16)
+        Me.Label8.TabIndex = 16
+        Me.Label8.Text = "PHONE NO"
+        '
+        'Label7
+        '
+        Me.Label7.AutoSize = True
+        Me.Label7.ForeColor = System.Drawing.Color.White
+        Me.Label7.Location = New System.Drawing.Point(10, 61)
+        Me.Label7.Name = "Label7"
+        Me.Label7.Size = New System.Drawing.Size(99, 16)
+        Me.Label7.TabIndex = 15
+        Me.Label7.Text = "TEACHER NAME"
+        '
+        'Label5
+        '
+        Me.Label5.AutoSize = True
+        Me.Label5.ForeColor = System.Drawing.Color.White
+        Me.Label5.Location = New System.Drawing.Point(10, 31)
+        Me.Label5.Name = "Label5"
+        Me.Label5.Size = New System.Drawing.Size(75, 16)
+        Me.Label5.TabIndex = 13
+        Me.Label5.Text = "TEACHER ID"
+        '
+        'txtCourseName
+        '
+        Me.txtCourseName.Location = New System.Drawing.Point(144, 261)
+        Me.txtCourseName.Name = "txtCourseName"
+        Me.txtCourseName.Size = New System.Drawing.Size(262, 22)
+        Me.txtCourseName.TabIndex = 6
+        '
+        'txtEmail
+        '
+        Me.txtEmail.Location = New System.Drawing.Point(144, 124)
+        Me.txtEmail.Name = "txtEmail"
+        Me.txtEmail.Size = New System.Drawing.Size(260, 22)
+        Me.txtEmail.TabIndex = 4
+        '
+        'txtPhoneNo
+        '
+        Me.txtPhoneNo.Location = New System.Drawing.Point(144, 91)
+        Me.txtPhoneNo.Name = "txtPhoneNo"
+        Me.txtPhoneNo.Size = New System.Drawing.Size(260, 22)
+        Me.txtPhoneNo.TabIndex = 3
+        '
+        'txtTeacherName
+        '
+        Me.txtTeacherName.Location = New System.Drawing.Point(144, 58)
+        Me.txtTeacherName.Name = "txtTeacherName"
+        Me.txtTeacherName.Size = New System.Drawing.Size(262, 22)
+        Me.txtTeacherName.TabIndex = 2
+        '
+        'lblTeacherID
+        '
+        Me.lblTeacherID.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.lblTeacherID.Location = New System.Drawing.Point(144, 26)
+        Me.lblTeacherID.Name = "lblTeacherID"
+        Me.lblTeacherID.Size = New System.Drawing.Size(80, 25)
+        Me.lblTeacherID.TabIndex = 0
+        Me.lblTeacherID.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'frmTeacher
+        '
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
+        Me.BackColor = System.Drawing.Color.Blue
+        Me.ClientSize = New System.Drawing.Size(920, 399)
+        Me.ControlBox = False
+        Me.Controls.Add(Me.GroupBox3)
+        Me.Controls.Add(Me.GroupBox2)
+        Me.Controls.Add(Me.GroupBox1)
+        Me.Controls.Add(Me.label1)
+        Me.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Name = "frmTeacher"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "TEACHER MANAGEMENT"
+        Me.GroupBox3.ResumeLayout(False)
+        Me.TableLayoutPanel1.ResumeLayout(False)
+        Me.GroupBox2.ResumeLayout(False)
+        CType(Me.grdTeacher, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DsTeacher1, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupBox1.ResumeLayout(False)
+        Me.GroupBox1.PerformLayout()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents btnAdd As System.Windows.Forms.Button
+    Friend WithEvents btnEdit As System.Windows.Forms.Button
+    Friend WithEvents btnDelete As System.Windows.Forms.Button
+    Friend WithEvents btnCancel As System.Windows.Forms.Button
+    Friend WithEvents btnSave As System.Windows.Forms.Button
+    Friend WithEvents btnClear As System.Windows.Forms.Button
+    Friend WithEvents btnLoad As System.Windows.Forms.Button
+    Friend WithEvents btnClose As System.Windows.Forms.Button
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents grdTeacher As System.Windows.Forms.DataGridView
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents txtAddress As System.Windows.Forms.TextBox
+    Friend WithEvents Label11 As System.Windows.Forms.Label
+    Friend WithEvents Label10 As System.Windows.Forms.Label
+    Friend WithEvents Label9 As System.Windows.Forms.Label
+    Friend WithEvents Label8 As System.Windows.Forms.Label
+    Friend WithEvents Label7 As System.Windows.Forms.Label
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents txtCourseName As System.Windows.Forms.TextBox
+    Friend WithEvents txtEmail As System.Windows.Forms.TextBox
+    Friend WithEvents txtPhoneNo As System.Windows.Forms.TextBox
+    Friend WithEvents txtTeacherName As System.Windows.Forms.TextBox
+    Friend WithEvents lblTeacherID As System.Windows.Forms.Label
+    Friend WithEvents TeacherIDDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TeacherNameDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents PhoneNoDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents EmailDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents AddressDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CourseIDDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents CourseNameDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DsTeacher1 As dsTeacher
+    Friend WithEvents txtCourseID As System.Windows.Forms.TextBox
+End Class
