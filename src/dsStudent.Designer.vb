@@ -11,6 +11,8 @@ Partial Public Class dsStudent
     Inherits Global.System.Data.DataSet
     
     Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
+    
+    Private tblStudentTable As tblStudentDataTable
 
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
@@ -263,6 +265,8 @@ Partial Public Class dsStudent
         Inherits Global.System.EventArgs
         
         Private _action As Global.System.Data.DataRowAction
+        
+        Private _row As tblStudentRow
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
