@@ -261,7 +261,7 @@ Partial Class frmTeacher
         '
         'TeacherNameDataGridViewTextBoxColumn
         '
-        Me.TeacherNameDataGridViewTextBoxColumn.DataPropertyName = "Name"
+        Me.TeacherNameDataGridViewTextBoxColumn.DataPropertyName = "TeacherName"
         Me.TeacherNameDataGridViewTextBoxColumn.HeaderText = "TEACHER NAME"
         Me.TeacherNameDataGridViewTextBoxColumn.Name = "TeacherNameDataGridViewTextBoxColumn"
         Me.TeacherNameDataGridViewTextBoxColumn.Width = 150

@@ -65,7 +65,7 @@ Public Class frmTeacher
         TeacherDatabind() '//Calling function to Display //
     End Sub
 
-    Private Sub frmTeacher_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmTeacher_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         dbtn()
         LoadTeachers()
         TeacherDatabind()
@@ -184,7 +184,7 @@ Public Class frmTeacher
         ' The boxes bind to the same tblTeacher object as the grid, so they share its current row,
         ' and picking a grid row fills the boxes.
         lblTeacherID.DataBindings.Add("text", DsTeacher1.tblTeacher, "TeacherID")
-        txtTeacherName.DataBindings.Add("text", DsTeacher1.tblTeacher, "Name")
+        txtTeacherName.DataBindings.Add("text", DsTeacher1.tblTeacher, "TeacherName")
         txtPhoneNo.DataBindings.Add("text", DsTeacher1.tblTeacher, "PhoneNo")
         txtEmail.DataBindings.Add("text", DsTeacher1.tblTeacher, "EMAIL")
         txtAddress.DataBindings.Add("text", DsTeacher1.tblTeacher, "ADDRESS")

@@ -1,0 +1,40 @@
+Public Class TeacherTests
+
+    Public Sub New()
+        Connect()
+    End Sub
+
+    <Fact>
+    Public Sub AddEditDeleteTeacher()
+        Dim form As frmTeacher = SMS.My.MyProject.Forms.frmTeacher
+        form.Show()
+        Try
+            form.btnAdd.PerformClick()
+            form.txtTeacherName.Text = "Grace Hopper"
+            form.txtPhoneNo.Text = "555-0100"
+            form.txtEmail.Text = "grace@school.example"
+            form.txtAddress.Text = "1 Main St"
+            form.txtCourseName.Text = "Maths"
+            form.btnSave.PerformClick()
+            Assert.Equal("Record Inserted Sucessfully", Messages.Last())
+            Dim id As Integer = CInt(Scalar("SELECT TeacherID FROM tblTeacher WHERE TeacherName = @p0", "Grace Hopper"))
+            Assert.Contains(form.DsTeacher1.tblTeacher.Rows.Cast(Of DataRow)(), Function(r) CInt(r("TeacherID")) = id)
+
+            form.btnLoad.PerformClick()
+            form.grdTeacher.CurrentCell = form.grdTeacher.Rows.Cast(Of DataGridViewRow)().First(Function(r) CInt(r.Cells(0).Value) = id).Cells(0)
+            Assert.Equal("Grace Hopper", form.txtTeacherName.Text)
+            form.btnEdit.PerformClick()
+            form.txtPhoneNo.Text = "555-0199"
+            form.btnSave.PerformClick()
+            Assert.Equal("Record Sucessfully Updated", Messages.Last())
+            Assert.Equal("555-0199", Scalar("SELECT PhoneNo FROM tblTeacher WHERE TeacherID = @p0", id))
+
+            form.btnDelete.PerformClick()
+            Assert.Equal("Record Deleted Sucessfully", Messages.Last())
+            Assert.Equal(0L, Convert.ToInt64(Scalar("SELECT COUNT(*) FROM tblTeacher WHERE TeacherID = @p0", id)))
+        Finally
+            form.Close()
+        End Try
+    End Sub
+
+End Class
