@@ -64,7 +64,7 @@ Partial Public Class frmMarks
         Call dataBinding()
     End Sub
 
-    Private Sub frmMarks_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmMarks_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Call formatbtnEnable()
         Call LoadDataGrid()
         Call dataBinding()

@@ -37,4 +37,21 @@ Public Class TeacherTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub UpdatingATeacherThatIsGoneShowsTheFailure()
+        Scalar("INSERT INTO tblTeacher (TeacherName, PhoneNo, CourseID, CourseName) VALUES (@p0, '1', 1, 'Art')", "Gone Teacher")
+        Dim form As frmTeacher = SMS.My.MyProject.Forms.frmTeacher
+        form.Show()
+        Try
+            Dim id As Integer = CInt(Scalar("SELECT TeacherID FROM tblTeacher WHERE TeacherName = @p0", "Gone Teacher"))
+            form.grdTeacher.CurrentCell = form.grdTeacher.Rows.Cast(Of DataGridViewRow)().First(Function(r) CInt(r.Cells(0).Value) = id).Cells(0)
+            Scalar("DELETE FROM tblTeacher WHERE TeacherID = @p0", id)
+            form.btnEdit.PerformClick()
+            form.btnSave.PerformClick()
+            Assert.Equal("Record not Added", Messages.Last())
+        Finally
+            form.Close()
+        End Try
+    End Sub
+
 End Class

@@ -1,0 +1,64 @@
+Public Class FeeTests
+
+    Public Sub New()
+        Connect()
+    End Sub
+
+    Private Shared Sub SelectFee(form As frmFeeDetails, feeId As Integer)
+        form.grdFee.CurrentCell = form.grdFee.Rows.Cast(Of DataGridViewRow)().First(Function(r) CInt(r.Cells(0).Value) = feeId).Cells(0)
+    End Sub
+
+    <Fact>
+    Public Sub AddEditDeleteFee()
+        Dim form As frmFeeDetails = SMS.My.MyProject.Forms.frmFeeDetails
+        form.Show()
+        Try
+            form.btnAdd.PerformClick()
+            form.txtStudentName.Text = "Ada Lovelace"
+            form.txtFormName.Text = "Form 2"
+            form.txtTerm.Text = "Term 1"
+            form.txtCourseID.Text = "3"
+            form.txtSchoolFeePerTerm.Text = "1500.50"
+            form.txtAmountPaid.Text = "500"
+            form.btnSave.PerformClick()
+            Assert.Equal("Fee details saved successfully", Messages.Last())
+            Dim row As DataRow = form.DsFee1.FeeTable.Rows.Cast(Of DataRow)().Single(Function(r) CStr(r("StudentName")) = "Ada Lovelace")
+            Assert.Equal(1000.5D, CDec(row("AmountLeft")))
+            Dim feeId As Integer = CInt(row("FeeID"))
+
+            form.btnLoad.PerformClick()
+            SelectFee(form, feeId)
+            Assert.Equal("Term 1", form.txtTerm.Text)
+            form.btnEdit.PerformClick()
+            form.txtAmountPaid.Text = "1500.50"
+            form.btnSave.PerformClick()
+            Assert.Equal("Fee details updated successfully", Messages.Last())
+            Assert.Equal(0D, Convert.ToDecimal(Scalar("SELECT AmountLeft FROM tblFee WHERE FeeID = @p0", feeId)))
+
+            form.btnDelete.PerformClick()
+            Assert.Equal("Fee details deleted successfully", Messages.Last())
+            Assert.Equal(0L, Convert.ToInt64(Scalar("SELECT COUNT(*) FROM tblFee WHERE StudentName = @p0", "Ada Lovelace")))
+        Finally
+            form.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub SavingAnEditOfAFeeThatIsGoneFails()
+        Scalar("INSERT INTO tblFee (StudentID, StudentName, CourseID, SchoolFeePerTerm, AmountPaid) VALUES (1, @p0, 1, 100, 0)", "Gone Student")
+        Dim form As frmFeeDetails = SMS.My.MyProject.Forms.frmFeeDetails
+        form.Show()
+        Try
+            Dim feeId As Integer = CInt(Scalar("SELECT FeeID FROM tblFee WHERE StudentName = @p0", "Gone Student"))
+            SelectFee(form, feeId)
+            Scalar("DELETE FROM tblFee WHERE FeeID = @p0", feeId)
+            form.btnEdit.PerformClick()
+            form.btnSave.PerformClick()
+            Assert.Equal("Record not updated successfully", Messages.Last())
+            Assert.False(form.btnAdd.Enabled)
+        Finally
+            form.Close()
+        End Try
+    End Sub
+
+End Class
