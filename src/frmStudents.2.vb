@@ -30,15 +30,15 @@ Partial Public Class frmStudents
         dtpCreatedDate.DataBindings.Add(ResourceStrings.ResourceStrings.GetString(247800), GetDataSet().tblStudent, ResourceStrings.ResourceStrings.GetString(17598))
         txtFirstName.DataBindings.Add(ResourceStrings.ResourceStrings.GetString(247800), GetDataSet().tblStudent, ResourceStrings.ResourceStrings.GetString(17624))
         txtMiddleName.DataBindings.Add(ResourceStrings.ResourceStrings.GetString(247800), GetDataSet().tblStudent, ResourceStrings.ResourceStrings.GetString(17646))
-        txtLastName.DataBindings.Add(ResourceStrings.ResourceStrings.GetString(247800), dsStudent.tblStudent, ResourceStrings.ResourceStrings.GetString(17670))
-        lblFullName.DataBindings.Add(ResourceStrings.ResourceStrings.GetString(247800), dsStudent.tblStudent, ResourceStrings.ResourceStrings.GetString(17690))
+        txtLastName.DataBindings.Add(ResourceStrings.ResourceStrings.GetString(247800), GetDataSet().tblStudent, ResourceStrings.ResourceStrings.GetString(17670))
+        lblFullName.DataBindings.Add(ResourceStrings.ResourceStrings.GetString(247800), GetDataSet().tblStudent, ResourceStrings.ResourceStrings.GetString(17690))
         txtGender.DataBindings.Add(ResourceStrings.ResourceStrings.GetString(247800), GetDataSet().tblStudent, ResourceStrings.ResourceStrings.GetString(17710))
-        dtpBirthDate.DataBindings.Add(ResourceStrings.ResourceStrings.GetString(247800), dsStudent.tblStudent, ResourceStrings.ResourceStrings.GetString(17726))
+        dtpBirthDate.DataBindings.Add(ResourceStrings.ResourceStrings.GetString(247800), GetDataSet().tblStudent, ResourceStrings.ResourceStrings.GetString(17726))
         lblAge.DataBindings.Add(ResourceStrings.ResourceStrings.GetString(247800), GetDataSet().tblStudent, ResourceStrings.ResourceStrings.GetString(17748))
-        txtGuardianName.DataBindings.Add(ResourceStrings.ResourceStrings.GetString(247800), dsStudent.tblStudent, ResourceStrings.ResourceStrings.GetString(17758))
-        txtAddress.DataBindings.Add(ResourceStrings.ResourceStrings.GetString(247800), dsStudent.tblStudent, ResourceStrings.ResourceStrings.GetString(12768))
+        txtGuardianName.DataBindings.Add(ResourceStrings.ResourceStrings.GetString(247800), GetDataSet().tblStudent, ResourceStrings.ResourceStrings.GetString(17758))
+        txtAddress.DataBindings.Add(ResourceStrings.ResourceStrings.GetString(247800), GetDataSet().tblStudent, ResourceStrings.ResourceStrings.GetString(12768))
         txtPhoneNo.DataBindings.Add(ResourceStrings.ResourceStrings.GetString(247800), GetDataSet().tblStudent, ResourceStrings.ResourceStrings.GetString(12716))
-        txtEmail.DataBindings.Add(ResourceStrings.ResourceStrings.GetString(247800), dsStudent.tblStudent, ResourceStrings.ResourceStrings.GetString(17786))
+        txtEmail.DataBindings.Add(ResourceStrings.ResourceStrings.GetString(247800), GetDataSet().tblStudent, ResourceStrings.ResourceStrings.GetString(17786))
     End Sub
 
     ''' <summary>

@@ -24,7 +24,7 @@ Partial Public Class frmStudents
         Me.Close()
     End Sub
 
-    Private Sub HandleFormLoad(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub HandleFormLoad(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
         ' This flag decides which branch HandleSaveClick takes, so it must be set before any save.
         ' Load sets it True and HandleAddClick sets it False.
         DataAccess.IsAuthenticated = True
@@ -57,7 +57,7 @@ Partial Public Class frmStudents
 
     End Sub
 
-    Private Sub HandleSaveClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub HandleSaveClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         Dim choose As Boolean
         ' The save path depends only on this flag. Any other code that changes
         ' DataAccess.IsAuthenticated between load or add and save changes which step runs.
@@ -70,7 +70,7 @@ Partial Public Class frmStudents
 
     End Sub
 
-    Private Sub HandleReset(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub HandleReset(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click
         SetButtonStates()
         ' The grid is detached before the fields are cleared, so no row stays on screen after a
         ' reset.
@@ -86,7 +86,7 @@ Partial Public Class frmStudents
         LoadStudentForm()
     End Sub
 
-    Private Sub HandleEditClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub HandleEditClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         SetActionButtonStates()
         LoadStudents()
         LoadStudentForm()
@@ -189,7 +189,7 @@ Partial Public Class frmStudents
         DataAccess.Connection.Open()
         DataAccess.Command = New SqlCommand()
         DataAccess.Command.Connection = DataAccess.Connection
-        DataAccess.Command.CommandText = ""
+        DataAccess.Command.CommandText = "spControlPanel"
         DataAccess.Command.CommandType = CommandType.StoredProcedure
         DataAccess.Adapter = New SqlDataAdapter(DataAccess.Command)
         ' The table is emptied before Fill, so repeated loads replace the rows instead of adding
@@ -199,5 +199,34 @@ Partial Public Class frmStudents
         ' The grid shows this same table instance, so a later Clear on it also empties the grid.
         grdStudent.DataSource = StudentData.tblStudent
     End Sub
+
+    ''' <summary>
+    ''' The steps the handlers above run on the form: Add opens the entry fields, Save inserts
+    ''' (flag True) or updates, Load and a finished insert return to browse mode, and the fields
+    ''' are cleared before LoadStudentForm binds them again.
+    ''' </summary>
+    Private Sub RunStudentInit(ByVal form As frmStudents)
+        form.EnableEntryFields()
+    End Sub
+
+    Private Sub RunMaintenanceStep(ByVal form As frmStudents)
+        form.SaveNewStudent()
+    End Sub
+
+    Private Sub RunLoadStep(ByVal form As frmStudents)
+        form.UpdateStudent()
+    End Sub
+
+    Private Sub RunRefreshStep(ByVal form As frmStudents)
+        form.SetActionButtonStates()
+    End Sub
+
+    Private Sub RunDataStep(ByVal form As frmStudents)
+        form.ClearFields()
+    End Sub
+
+    Private Function GetDataSet() As dsStudent
+        Return StudentData
+    End Function
 
 End Class
