@@ -4,10 +4,6 @@ Public Class FeeTests
         Connect()
     End Sub
 
-    Private Shared Sub SelectFee(form As frmFeeDetails, feeId As Integer)
-        form.grdFee.CurrentCell = form.grdFee.Rows.Cast(Of DataGridViewRow)().First(Function(r) CInt(r.Cells(0).Value) = feeId).Cells(0)
-    End Sub
-
     <Fact>
     Public Sub AddEditDeleteFee()
         Dim form As frmFeeDetails = SMS.My.MyProject.Forms.frmFeeDetails
@@ -27,7 +23,7 @@ Public Class FeeTests
             Dim feeId As Integer = CInt(row("FeeID"))
 
             form.btnLoad.PerformClick()
-            SelectFee(form, feeId)
+            SelectRow(form.grdFee, feeId)
             Assert.Equal("Term 1", form.txtTerm.Text)
             form.btnEdit.PerformClick()
             form.txtAmountPaid.Text = "1500.50"
@@ -50,7 +46,7 @@ Public Class FeeTests
         form.Show()
         Try
             Dim feeId As Integer = CInt(Scalar("SELECT FeeID FROM tblFee WHERE StudentName = @p0", "Gone Student"))
-            SelectFee(form, feeId)
+            SelectRow(form.grdFee, feeId)
             Scalar("DELETE FROM tblFee WHERE FeeID = @p0", feeId)
             form.btnEdit.PerformClick()
             form.btnSave.PerformClick()

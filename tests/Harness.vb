@@ -44,6 +44,11 @@ Public Module Harness
         Next
     End Sub
 
+    ''' <summary>Makes the grid row whose first cell holds the id the current row.</summary>
+    Public Sub SelectRow(grid As DataGridView, id As Integer)
+        grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CInt(r.Cells(0).Value) = id).Cells(0)
+    End Sub
+
     Public Function Scalar(sql As String, ParamArray values As Object()) As Object
         Using connection As New SqlConnection(AppData.DataAccess.ConnectionString)
             connection.Open()

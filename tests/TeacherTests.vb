@@ -21,7 +21,7 @@ Public Class TeacherTests
             Assert.Contains(form.DsTeacher1.tblTeacher.Rows.Cast(Of DataRow)(), Function(r) CInt(r("TeacherID")) = id)
 
             form.btnLoad.PerformClick()
-            form.grdTeacher.CurrentCell = form.grdTeacher.Rows.Cast(Of DataGridViewRow)().First(Function(r) CInt(r.Cells(0).Value) = id).Cells(0)
+            SelectRow(form.grdTeacher, id)
             Assert.Equal("Grace Hopper", form.txtTeacherName.Text)
             form.btnEdit.PerformClick()
             form.txtPhoneNo.Text = "555-0199"
@@ -44,7 +44,7 @@ Public Class TeacherTests
         form.Show()
         Try
             Dim id As Integer = CInt(Scalar("SELECT TeacherID FROM tblTeacher WHERE TeacherName = @p0", "Gone Teacher"))
-            form.grdTeacher.CurrentCell = form.grdTeacher.Rows.Cast(Of DataGridViewRow)().First(Function(r) CInt(r.Cells(0).Value) = id).Cells(0)
+            SelectRow(form.grdTeacher, id)
             Scalar("DELETE FROM tblTeacher WHERE TeacherID = @p0", id)
             form.btnEdit.PerformClick()
             form.btnSave.PerformClick()

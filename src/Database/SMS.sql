@@ -174,3 +174,23 @@ CREATE PROCEDURE dbo.spRemoveFeeDetails @FeeID int
 AS
     DELETE FROM dbo.tblFee WHERE FeeID = @FeeID;
 GO
+
+CREATE PROCEDURE dbo.spClassTable
+AS
+    SELECT ClassID, ClassName FROM dbo.tblClass;
+GO
+
+CREATE PROCEDURE dbo.spClassInsert @ClassName nvarchar(50)
+AS
+    INSERT INTO dbo.tblClass (ClassName) VALUES (@ClassName);
+GO
+
+CREATE PROCEDURE dbo.spClassUpdate @ClassID int, @ClassName nvarchar(50)
+AS
+    UPDATE dbo.tblClass SET ClassName = @ClassName WHERE ClassID = @ClassID;
+GO
+
+CREATE PROCEDURE dbo.spClassDelete @ClassID int
+AS
+    DELETE FROM dbo.tblClass WHERE ClassID = @ClassID;
+GO
