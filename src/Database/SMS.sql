@@ -82,7 +82,7 @@ GO
 
 CREATE TABLE dbo.tblLogin (
     LoginID int IDENTITY(1,1) NOT NULL PRIMARY KEY,
-    LoginName nvarchar(10) NOT NULL UNIQUE,
+    LoginName nvarchar(10) NOT NULL,
     Password nvarchar(10) NOT NULL,
     FullName nvarchar(50) NOT NULL
 );
@@ -193,4 +193,19 @@ GO
 CREATE PROCEDURE dbo.spClassDelete @ClassID int
 AS
     DELETE FROM dbo.tblClass WHERE ClassID = @ClassID;
+GO
+
+CREATE PROCEDURE dbo.spLogin @LoginName nvarchar(10), @Password nvarchar(10)
+AS
+    SELECT LoginID, LoginName, FullName FROM dbo.tblLogin WHERE LoginName = @LoginName AND Password = @Password;
+GO
+
+CREATE PROCEDURE dbo.spRegisterUser @FullName nvarchar(50), @LoginName nvarchar(10), @Password nvarchar(10)
+AS
+    INSERT INTO dbo.tblLogin (LoginName, Password, FullName) VALUES (@LoginName, @Password, @FullName);
+GO
+
+CREATE PROCEDURE dbo.spChangePassword @LoginName nvarchar(10), @OldPassword nvarchar(10), @NewPassword nvarchar(10)
+AS
+    UPDATE dbo.tblLogin SET Password = @NewPassword WHERE LoginName = @LoginName AND Password = @OldPassword;
 GO
