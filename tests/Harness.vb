@@ -9,23 +9,32 @@ Imports System.Reflection
 Public Module Harness
 
     Public ReadOnly Messages As New List(Of String)
+    Public ReadOnly ClosedScreens As New List(Of Form)
+    Private closeScreen As Boolean
     Private answer As DialogResult = DialogResult.Yes
     Private WithEvents dialogTimer As Timer
 
     ''' <summary>
     ''' The test runner's process does not read SMS.exe.config, so the program's own setting is
-    ''' taken from it here; then, as the start does, DataAccess takes it from My.Settings.
+    ''' taken from it here; then DataAccess takes it from My.Settings, as the start does, and the
+    ''' start's My.Application is made.
     ''' </summary>
     Public Sub Connect()
         Dim config = ConfigurationManager.OpenExeConfiguration(GetType(frmTeacher).Assembly.Location)
         SMS.My.MySettings.Default("SMSConnectionString") = config.ConnectionStrings.ConnectionStrings("SMS.My.MySettings.SMSConnectionString").ConnectionString
         AppData.DataAccess.ConnectionString = SMS.My.MySettings.Default.SMSConnectionString
+        Assert.NotNull(SMS.My.MyProject.Application)
         If dialogTimer Is Nothing Then
             dialogTimer = New Timer With {.Interval = 50}
             dialogTimer.Start()
         End If
         Messages.Clear()
         answer = DialogResult.Yes
+    End Sub
+
+    ''' <summary>The next screen opened modally is closed again once it shows.</summary>
+    Public Sub CloseNextScreen()
+        closeScreen = True
     End Sub
 
     ''' <summary>The answer given to the next question (Yes unless set).</summary>
@@ -40,6 +49,10 @@ Public Module Harness
                 Dim buttons = CType(f.GetType().GetField("msgbox_buttons", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), MessageBoxButtons)
                 f.DialogResult = If(buttons = MessageBoxButtons.OK, DialogResult.OK, answer)
                 answer = DialogResult.Yes
+            ElseIf closeScreen AndAlso f.Modal AndAlso f.Visible Then
+                closeScreen = False
+                ClosedScreens.Add(f)
+                f.Close()
             End If
         Next
     End Sub

@@ -10,6 +10,10 @@ Namespace My
             Me.EnableVisualStyles = True
             Me.SaveMySettingsOnExit = True
             Me.ShutdownStyle = Global.Microsoft.VisualBasic.ApplicationServices.ShutdownMode.AfterMainFormCloses
+            ' An error that a screen meets is shown and the program goes on, as with the framework's
+            ' own error dialog; Mono would otherwise end the program where it deems the session
+            ' not interactive.
+            AddHandler Global.System.Windows.Forms.Application.ThreadException, Sub(sender, e) Global.System.Windows.Forms.MessageBox.Show(e.Exception.Message, Global.System.Windows.Forms.Application.ProductName)
         End Sub
 
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _

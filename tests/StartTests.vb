@@ -1,0 +1,71 @@
+Public Class StartTests
+
+    Public Sub New()
+        Connect()
+    End Sub
+
+    Private Shared Function SignIn(name As String, password As String) As frmLogin
+        Dim login As New frmLogin()
+        login.Show()
+        login.txtLoginName.Text = name
+        login.txtPassword.Text = password
+        login.btnLogin.PerformClick()
+        Return login
+    End Function
+
+    <Fact>
+    Public Sub FirstLoginReachesTheMainMenuWhoseButtonsOpenTheirScreens()
+        Dim login As frmLogin = SignIn("admin", "admin")
+        Dim menu As frmMain = SMS.My.MyProject.Forms.frmMain
+        Try
+            Assert.True(menu.Visible)
+            Assert.False(login.Visible)
+            Assert.Equal("admin", AppData.DataAccess.UserName)
+
+            ' A screen opens modally from its button, and the menu comes back when it closes.
+            CloseNextScreen()
+            menu.btnTeachers.PerformClick()
+            Assert.IsType(Of frmTeacher)(ClosedScreens.Last())
+            CloseNextScreen()
+            menu.btnReport.PerformClick()
+            Assert.IsType(Of frmReport)(ClosedScreens.Last())
+        Finally
+            menu.Close()
+            login.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub WrongPairAndEmptyBoxAreRefused()
+        Dim login As frmLogin = SignIn("admin", "nope")
+        Try
+            Assert.Equal("Wrong login name or password", Messages.Last())
+            Assert.True(login.Visible)
+            login.txtLoginName.Text = ""
+            login.txtPassword.Text = "admin"
+            login.btnLogin.PerformClick()
+            Assert.Equal("Enter the login name and the password", Messages.Last())
+            Assert.True(login.Visible)
+        Finally
+            login.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub MarksScreenOpensAndSwitchesModes()
+        Dim form As frmMarks = SMS.My.MyProject.Forms.frmMarks
+        form.Show()
+        Try
+            Assert.True(form.Visible)
+            form.btnAdd.PerformClick()
+            Assert.True(form.btnSave.Enabled)
+            Assert.True(form.txtStudentMark.Enabled)
+            form.btnCancel.PerformClick()
+            Assert.True(form.btnAdd.Enabled)
+            Assert.False(form.txtStudentMark.Enabled)
+        Finally
+            form.Close()
+        End Try
+    End Sub
+
+End Class
