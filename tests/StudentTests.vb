@@ -8,8 +8,8 @@ Public Class StudentTests
     Public Sub OpenListsStudentsAndAddInsertsOne()
         Scalar("INSERT INTO tblStudent (FirstName, LastName, Gender, BirthDate, GuardianName) VALUES (@p0, 'Turing', 'M', '2010-06-23', 'Ethel')", "Alan")
         Dim form As frmStudents = SMS.My.MyProject.Forms.frmStudents
-        ' Load stops where LoadStudentForm binds the boxes through hidden property names; Mono
-        ' reports that and the screen opens with the grid filled.
+        ' Load stops where LoadStudentForm binds the boxes through hidden property names; the start
+        ' shows that error and the screen opens with the grid filled.
         form.Show()
         Try
             Dim listed = form.StudentData.tblStudent.Rows.Cast(Of DataRow)().Single(Function(r) CStr(r("FirstName")) = "Alan")
@@ -27,6 +27,11 @@ Public Class StudentTests
             Assert.Equal(1L, Convert.ToInt64(Scalar("SELECT COUNT(*) FROM tblStudent WHERE FirstName = @p0", "Katherine")))
             Assert.Contains(form.StudentData.tblStudent.Rows.Cast(Of DataRow)(), Function(r) CStr(r("FirstName")) = "Katherine")
             Assert.True(form.btnAdd.Enabled)
+
+            AnswerNext(DialogResult.No)
+            form.btnDelete.PerformClick()
+            Assert.Equal("Are you sure to Delete?", Messages.Last())
+            Assert.Equal(1L, Convert.ToInt64(Scalar("SELECT COUNT(*) FROM tblStudent WHERE FirstName = @p0", "Katherine")))
         Finally
             form.Close()
         End Try
