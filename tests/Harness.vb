@@ -62,6 +62,16 @@ Public Module Harness
         grid.CurrentCell = grid.Rows.Cast(Of DataGridViewRow)().First(Function(r) CInt(r.Cells(0).Value) = id).Cells(0)
     End Sub
 
+    ''' <summary>Signs in through a new frmLogin, as the start's screen does.</summary>
+    Public Function SignIn(name As String, password As String) As frmLogin
+        Dim login As New frmLogin()
+        login.Show()
+        login.txtLoginName.Text = name
+        login.txtPassword.Text = password
+        login.btnLogin.PerformClick()
+        Return login
+    End Function
+
     Public Function Scalar(sql As String, ParamArray values As Object()) As Object
         Using connection As New SqlConnection(AppData.DataAccess.ConnectionString)
             connection.Open()

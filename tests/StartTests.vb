@@ -4,15 +4,6 @@ Public Class StartTests
         Connect()
     End Sub
 
-    Private Shared Function SignIn(name As String, password As String) As frmLogin
-        Dim login As New frmLogin()
-        login.Show()
-        login.txtLoginName.Text = name
-        login.txtPassword.Text = password
-        login.btnLogin.PerformClick()
-        Return login
-    End Function
-
     <Fact>
     Public Sub FirstLoginReachesTheMainMenuWhoseButtonsOpenTheirScreens()
         Dim login As frmLogin = SignIn("admin", "admin")

@@ -5,11 +5,7 @@ Public Class UserTests
     End Sub
 
     Private Shared Function CanSignIn(name As String, password As String) As Boolean
-        Dim login As New frmLogin()
-        login.Show()
-        login.txtLoginName.Text = name
-        login.txtPassword.Text = password
-        login.btnLogin.PerformClick()
+        Dim login As frmLogin = SignIn(name, password)
         Dim signedIn As Boolean = Not login.Visible
         login.Close()
         SMS.My.MyProject.Forms.frmMain.Close()

@@ -43,6 +43,8 @@ Public Class Engine
 
     Private Const DateFormat As String = "yyyy-MM-dd HH:mm:ss"
     Private Shared ReadOnly Invariant As CultureInfo = CultureInfo.InvariantCulture
+    ''' <summary>The TDS command codes that DONE tokens carry with a row count.</summary>
+    Private Shared ReadOnly Commands As New Dictionary(Of String, Integer) From {{"INSERT", &HC3}, {"DELETE", &HC4}, {"UPDATE", &HC5}}
 
     Private ReadOnly connection As SqliteConnection
     Private ReadOnly procedures As New Dictionary(Of String, Procedure)(StringComparer.OrdinalIgnoreCase)
@@ -173,10 +175,9 @@ Public Class Engine
                     result.Command = &HC1
                     result.HasCount = Not noCount
                 Else
-                    Dim commands As New Dictionary(Of String, Integer) From {{"INSERT", &HC3}, {"DELETE", &HC4}, {"UPDATE", &HC5}}
                     reader.Close()
-                    If commands.ContainsKey(keyword) Then
-                        result.Command = commands(keyword)
+                    If Commands.ContainsKey(keyword) Then
+                        result.Command = Commands(keyword)
                         result.Count = reader.RecordsAffected
                         result.HasCount = Not noCount
                     End If

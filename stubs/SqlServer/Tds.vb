@@ -283,6 +283,11 @@ End Class
 
 ''' <summary>Reads the values of an RPC request (TYPE_INFO followed by the value).</summary>
 Public Class TokenReader
+    ''' <summary>Fixed-length types: their size and the nullable type decoded in their place.</summary>
+    Private Shared ReadOnly FixedTypes As New Dictionary(Of Byte, Byte()) From {
+        {&H30, {1, &H26}}, {&H32, {1, &H68}}, {&H34, {2, &H26}}, {&H38, {4, &H26}}, {&H7F, {8, &H26}}, {&H3B, {4, &H6D}},
+        {&H3E, {8, &H6D}}, {&H3C, {8, &H6E}}, {&H7A, {4, &H6E}}, {&H3A, {4, &H6F}}, {&H3D, {8, &H6F}}}
+
     Private ReadOnly data As Byte()
     Public Position As Integer
 
@@ -316,9 +321,7 @@ Public Class TokenReader
         Dim type As Byte = Byte1()
         Select Case type
             Case &H30, &H32, &H34, &H38, &H7F, &H3B, &H3E, &H3C, &H7A, &H3A, &H3D
-                Dim sizes As New Dictionary(Of Byte, Integer) From {{&H30, 1}, {&H32, 1}, {&H34, 2}, {&H38, 4}, {&H7F, 8}, {&H3B, 4}, {&H3E, 8}, {&H3C, 8}, {&H7A, 4}, {&H3A, 4}, {&H3D, 8}}
-                Dim fixedMap As New Dictionary(Of Byte, Byte) From {{&H30, &H26}, {&H32, &H68}, {&H34, &H26}, {&H38, &H26}, {&H7F, &H26}, {&H3B, &H6D}, {&H3E, &H6D}, {&H3C, &H6E}, {&H7A, &H6E}, {&H3A, &H6F}, {&H3D, &H6F}}
-                Return Decode(fixedMap(type), Take(sizes(type)), 0)
+                Return Decode(FixedTypes(type)(1), Take(FixedTypes(type)(0)), 0)
             Case &H26, &H68, &H6D, &H6E, &H6F, &H24
                 Byte1()
                 Return ReadByteLength(type, 0)
