@@ -238,7 +238,7 @@ Public Class frmFeeDetails
         txtSchoolFeePerTerm.DataBindings.Add("Text", DsFee1.FeeTable, "SchoolFeePerTerm")
         txtAmountPaid.DataBindings.Add("Text", DsFee1.FeeTable, "AmountPaid")
         lblAmountLeft.DataBindings.Add("Text", DsFee1.FeeTable, "AmountLeft")
-        dtpPaymentDate.DataBindings.Add("Text", DsFee1.FeeTable, "PaymentDate")
+        dtpPaymentDate.DataBindings.Add("Value", DsFee1.FeeTable, "PaymentDate", True)
 
     End Sub
 

@@ -6,6 +6,7 @@ Public Class FeeTests
 
     <Fact>
     Public Sub AddEditDeleteFee()
+        Scalar("INSERT INTO tblFee (StudentID, StudentName, CourseID, SchoolFeePerTerm, AmountPaid, PaymentDate) VALUES (1, @p0, 1, 100, 100, @p1)", "Paid Today", Date.Today)
         Dim form As frmFeeDetails = SMS.My.MyProject.Forms.frmFeeDetails
         form.Show()
         Try
@@ -16,6 +17,7 @@ Public Class FeeTests
             form.txtCourseID.Text = "3"
             form.txtSchoolFeePerTerm.Text = "1500.50"
             form.txtAmountPaid.Text = "500"
+            form.dtpPaymentDate.Value = New Date(2026, 9, 1)
             form.btnSave.PerformClick()
             Assert.Equal("Fee details saved successfully", Messages.Last())
             Dim row As DataRow = form.DsFee1.FeeTable.Rows.Cast(Of DataRow)().Single(Function(r) CStr(r("StudentName")) = "Ada Lovelace")
@@ -23,14 +25,19 @@ Public Class FeeTests
             Dim feeId As Integer = CInt(row("FeeID"))
 
             form.btnLoad.PerformClick()
+            SelectRow(form.grdFee, CInt(Scalar("SELECT FeeID FROM tblFee WHERE StudentName = @p0", "Paid Today")))
+            Assert.Equal(Date.Today, form.dtpPaymentDate.Value.Date)
             SelectRow(form.grdFee, feeId)
             Assert.Equal("Term 1", form.txtTerm.Text)
+            Assert.Equal(New Date(2026, 9, 1), form.dtpPaymentDate.Value.Date)
             form.btnEdit.PerformClick()
             form.txtAmountPaid.Text = "1500.50"
             form.btnSave.PerformClick()
             Assert.Equal("Fee details updated successfully", Messages.Last())
             Assert.Equal(0D, Convert.ToDecimal(Scalar("SELECT AmountLeft FROM tblFee WHERE FeeID = @p0", feeId)))
+            Assert.Equal(New Date(2026, 9, 1), CDate(Scalar("SELECT PaymentDate FROM tblFee WHERE FeeID = @p0", feeId)).Date)
 
+            SelectRow(form.grdFee, feeId)
             form.btnDelete.PerformClick()
             Assert.Equal("Fee details deleted successfully", Messages.Last())
             Assert.Equal(0L, Convert.ToInt64(Scalar("SELECT COUNT(*) FROM tblFee WHERE StudentName = @p0", "Ada Lovelace")))
@@ -47,6 +54,7 @@ Public Class FeeTests
         Try
             Dim feeId As Integer = CInt(Scalar("SELECT FeeID FROM tblFee WHERE StudentName = @p0", "Gone Student"))
             SelectRow(form.grdFee, feeId)
+            Assert.Empty(Messages)
             Scalar("DELETE FROM tblFee WHERE FeeID = @p0", feeId)
             form.btnEdit.PerformClick()
             form.btnSave.PerformClick()

@@ -169,6 +169,8 @@ Public Class Engine
                         result.Rows.Add(row)
                         For i As Integer = 0 To row.Length - 1
                             If result.Columns(i).Kind = ColumnKind.Int AndAlso TypeOf row(i) Is Long AndAlso (CLng(row(i)) > Integer.MaxValue OrElse CLng(row(i)) < Integer.MinValue) Then result.Columns(i).Size = 8
+                            ' A column without a declared type (a computed one) is typed from the first row; a later fraction makes it float.
+                            If result.Columns(i).Kind = ColumnKind.Int AndAlso TypeOf row(i) Is Double Then result.Columns(i).Kind = ColumnKind.Float
                         Next
                     End While
                     result.Count = result.Rows.Count
