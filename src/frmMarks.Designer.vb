@@ -335,7 +335,7 @@ Partial Class frmMarks
         Me.Label10.Name = "Label10"
         Me.Label10.Size = New System.Drawing.Size(93, 16)
         Me.Label10.TabIndex = 18
-        Me.Label10.Text = "Course Name"
+        Me.Label10.Text = "Student Name"
         '
         'Label9
         '
@@ -345,7 +345,7 @@ Partial Class frmMarks
         Me.Label9.Name = "Label9"
         Me.Label9.Size = New System.Drawing.Size(91, 16)
         Me.Label9.TabIndex = 17
-        Me.Label9.Text = "Student Name"
+        Me.Label9.Text = "Course Name"
         '
         'Label8
         '

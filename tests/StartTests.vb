@@ -48,6 +48,10 @@ Public Class StartTests
         form.Show()
         Try
             Assert.True(form.Visible)
+            ' Each name box has the caption of its own field beside it.
+            Dim caption = Function(box As Control) form.GroupBox1.Controls.OfType(Of Label)().Single(Function(l) Math.Abs(l.Top - box.Top) < box.Height).Text
+            Assert.Equal("Student Name", caption(form.txtStudentName))
+            Assert.Equal("Course Name", caption(form.txtCourseName))
             form.btnAdd.PerformClick()
             Assert.True(form.btnSave.Enabled)
             Assert.True(form.txtStudentMark.Enabled)
