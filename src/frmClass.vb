@@ -108,6 +108,7 @@ Public Class frmClass
         AppData.DataAccess.Adapter = New SqlDataAdapter(AppData.DataAccess.Command)
         DsClass1.tblClass.Clear()
         AppData.DataAccess.Adapter.Fill(DsClass1.tblClass)
+        AppData.DataAccess.Connection.Close()
         grdClass.DataSource = DsClass1.tblClass
     End Sub
 
@@ -126,11 +127,13 @@ Public Class frmClass
         AppData.DataAccess.Command.CommandType = CommandType.StoredProcedure
         AppData.DataAccess.Command.Parameters.Add(New SqlParameter("@ClassName", txtClassName.Text))
         If AppData.DataAccess.Command.ExecuteNonQuery() > 0 Then
+            AppData.DataAccess.Connection.Close()
             MessageBox.Show("Record inserted successfully", Application.ProductName)
             Call BrowseMode()
             Call DisableTextBoxes()
             Call LoadRecords()
         Else
+            AppData.DataAccess.Connection.Close()
             MessageBox.Show("Record not saved", Application.ProductName)
         End If
     End Sub
@@ -146,11 +149,13 @@ Public Class frmClass
         AppData.DataAccess.Command.Parameters.Add(New SqlParameter("@ClassID", lblClassID.Text))
         AppData.DataAccess.Command.Parameters.Add(New SqlParameter("@ClassName", txtClassName.Text))
         If AppData.DataAccess.Command.ExecuteNonQuery() > 0 Then
+            AppData.DataAccess.Connection.Close()
             MessageBox.Show("Record updated successfully", Application.ProductName)
             Call BrowseMode()
             Call DisableTextBoxes()
             Call LoadRecords()
         Else
+            AppData.DataAccess.Connection.Close()
             MessageBox.Show("Record not saved", Application.ProductName)
         End If
     End Sub
@@ -164,9 +169,11 @@ Public Class frmClass
         AppData.DataAccess.Command.CommandType = CommandType.StoredProcedure
         AppData.DataAccess.Command.Parameters.Add(New SqlParameter("@ClassID", lblClassID.Text))
         If AppData.DataAccess.Command.ExecuteNonQuery() > 0 Then
+            AppData.DataAccess.Connection.Close()
             MessageBox.Show("Record deleted successfully", Application.ProductName)
             Call LoadRecords()
         Else
+            AppData.DataAccess.Connection.Close()
             MessageBox.Show("Record not saved", Application.ProductName)
         End If
     End Sub

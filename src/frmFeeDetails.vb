@@ -204,6 +204,7 @@ Public Class frmFeeDetails
         ' removed in the database.
         DsFee1.FeeTable.Clear()
         AppData.DataAccess.Adapter.Fill(DsFee1.FeeTable)
+        AppData.DataAccess.Connection.Close()
         grdFee.DataSource = DsFee1.FeeTable
 
     End Sub
@@ -222,6 +223,7 @@ Public Class frmFeeDetails
         ' refer to freshly loaded rows.
         DsFee1.FeeTable.Clear()
         AppData.DataAccess.Adapter.Fill(DsFee1.FeeTable)
+        AppData.DataAccess.Connection.Close()
         grdFee.DataSource = DsFee1.FeeTable
 
         ' A control cannot take a second binding on the same property, so the old bindings are
@@ -268,6 +270,7 @@ Public Class frmFeeDetails
         ' ExecuteNonQuery returns the rows affected, or -1 when the procedure reports no count, so
         ' that case also shows the failure message.
         If AppData.DataAccess.Command.ExecuteNonQuery() > 0 Then
+            AppData.DataAccess.Connection.Close()
             MessageBox.Show("Fee details saved successfully", Application.ProductName)
             Call BrowseMode()
             Call DisableTextBoxes()
@@ -275,6 +278,7 @@ Public Class frmFeeDetails
             ' pressed.
             Call LoadFees()
         Else
+            AppData.DataAccess.Connection.Close()
             MessageBox.Show("Record not updated successfully", Application.ProductName)
         End If
 
@@ -301,6 +305,7 @@ Public Class frmFeeDetails
         AppData.DataAccess.Command.Parameters.Add(New SqlParameter("@AmountPaid", Me.txtAmountPaid.Text))
         AppData.DataAccess.Command.Parameters.Add(New SqlParameter("@PaymentDate", Me.dtpPaymentDate.Value))
         intResponse = AppData.DataAccess.Command.ExecuteNonQuery()
+        AppData.DataAccess.Connection.Close()
 
         If intResponse > 0 Then
 
@@ -332,11 +337,13 @@ Public Class frmFeeDetails
         ' The row removed is the one whose FeeID lblFeeID currently shows.
         AppData.DataAccess.Command.Parameters.Add(New SqlParameter("@FeeID", Me.lblFeeID.Text))
         If AppData.DataAccess.Command.ExecuteNonQuery() > 0 Then
+            AppData.DataAccess.Connection.Close()
             MessageBox.Show("Fee details deleted successfully", Application.ProductName)
             Call LoadFees()
 
         Else
 
+            AppData.DataAccess.Connection.Close()
             MessageBox.Show("Record not updated successfully", Application.ProductName)
 
         End If

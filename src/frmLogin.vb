@@ -22,6 +22,7 @@ Public Class frmLogin
         ' A row comes back only for a matching pair.
         DataAccess.IsAuthenticated = DataAccess.Reader.Read()
         DataAccess.Reader.Close()
+        DataAccess.Connection.Close()
         If DataAccess.IsAuthenticated Then
             DataAccess.UserName = txtLoginName.Text
             DataAccess.Password = txtPassword.Text

@@ -142,6 +142,7 @@ Partial Public Class frmMarks
         ' Clearing first makes the fill replace the rows instead of adding to them.
         DsMark1.tblMark.Clear()
         AppData.DataAccess.Adapter.Fill(DsMark1.tblMark)
+        AppData.DataAccess.Connection.Close()
         ' This is reassigned because Clear sets the grid's source to Nothing.
         grdMark.DataSource = DsMark1.tblMark
     End Sub
@@ -156,6 +157,7 @@ Partial Public Class frmMarks
         AppData.DataAccess.Adapter = New SqlDataAdapter(AppData.DataAccess.Command)
         DsMark1.tblMark.Clear()
         AppData.DataAccess.Adapter.Fill(DsMark1.tblMark)
+        AppData.DataAccess.Connection.Close()
         grdMark.DataSource = DsMark1.tblMark
         ' A property can hold only one binding, so the old bindings are removed before they are
         ' added again.
@@ -185,6 +187,7 @@ Partial Public Class frmMarks
         ' ExecuteNonQuery returns the number of affected rows, or -1 when the procedure reports no
         ' counts. Both 0 and -1 fall through to the failure message.
         If AppData.DataAccess.Command.ExecuteNonQuery() > 0 Then
+            AppData.DataAccess.Connection.Close()
             MessageBox.Show(ResourceStrings.ResourceStrings.fZh1ZVmdD2(247844), Application.ProductName)
             Call formatbtnEnable()
             Call dataTextBoxDisable()
@@ -193,6 +196,7 @@ Partial Public Class frmMarks
             Call LoadDataGrid()
             Exit Sub
         End If
+        AppData.DataAccess.Connection.Close()
         MessageBox.Show(ResourceStrings.ResourceStrings.fZh1ZVmdD2(247896), Application.ProductName)
     End Sub
 
@@ -211,11 +215,13 @@ Partial Public Class frmMarks
         AppData.DataAccess.Command.Parameters.Add(New SqlParameter(ResourceStrings.ResourceStrings.fZh1ZVmdD2(7918), txtStudentName.Text))
         AppData.DataAccess.Command.Parameters.Add(New SqlParameter(ResourceStrings.ResourceStrings.fZh1ZVmdD2(11462), txtStudentMark.Text))
         If AppData.DataAccess.Command.ExecuteNonQuery() > 0 Then
+            AppData.DataAccess.Connection.Close()
             MessageBox.Show(ResourceStrings.ResourceStrings.fZh1ZVmdD2(247988), Application.ProductName)
             Call formatbtnEnable()
             Call dataTextBoxDisable()
             Call LoadDataGrid()
         Else
+            AppData.DataAccess.Connection.Close()
             MessageBox.Show(ResourceStrings.ResourceStrings.fZh1ZVmdD2(247896), Application.ProductName)
         End If
     End Sub
@@ -232,6 +238,7 @@ Partial Public Class frmMarks
         ' string as the ID.
         AppData.DataAccess.Command.Parameters.Add(New SqlParameter(ResourceStrings.ResourceStrings.fZh1ZVmdD2(12442), lblMarkID.Text))
         deleted = AppData.DataAccess.Command.ExecuteNonQuery() > 0
+        AppData.DataAccess.Connection.Close()
         If deleted Then
             MessageBox.Show(ResourceStrings.ResourceStrings.fZh1ZVmdD2(248076), Application.ProductName)
             Call LoadDataGrid()

@@ -196,6 +196,7 @@ Partial Public Class frmStudents
         ' to them.
         StudentData.tblStudent.Clear()
         DataAccess.Adapter.Fill(StudentData.tblStudent)
+        DataAccess.Connection.Close()
         ' The grid shows this same table instance, so a later Clear on it also empties the grid.
         grdStudent.DataSource = StudentData.tblStudent
     End Sub

@@ -157,6 +157,7 @@ Public Class frmTeacher
         ' The table is cleared first so that a second load does not add the rows again.
         DsTeacher1.tblTeacher.Clear()
         DataAccess.Adapter.Fill(DsTeacher1.tblTeacher)
+        DataAccess.Connection.Close()
         grdTeacher.DataSource = DsTeacher1.tblTeacher
     End Sub
 #End Region
@@ -175,6 +176,7 @@ Public Class frmTeacher
 
         DsTeacher1.tblTeacher.Clear()
         DataAccess.Adapter.Fill(DsTeacher1.tblTeacher)
+        DataAccess.Connection.Close()
         grdTeacher.DataSource = DsTeacher1.tblTeacher
 
         ' DataBindings.Add throws if a control already has a binding for the same property, so the
@@ -215,6 +217,7 @@ Public Class frmTeacher
         ' ExecuteNonQuery returns the number of rows affected; a procedure that turns off row
         ' counts returns -1, which lands on the failure message.
         If DataAccess.Command.ExecuteNonQuery > 0 Then
+            DataAccess.Connection.Close()
             MessageBox.Show("Record Inserted Sucessfully", Application.ProductName)
 
             '//Enable and Disable Control //
@@ -225,6 +228,7 @@ Public Class frmTeacher
             LoadTeachers()
             Exit Sub
         End If
+        DataAccess.Connection.Close()
         MessageBox.Show("Record not Added", Application.ProductName)
     End Sub
 #End Region
@@ -249,6 +253,7 @@ Public Class frmTeacher
         DataAccess.Command.Parameters.Add(New SqlParameter("@coursename", txtCourseName.Text))
 
         Dim Execute As Boolean = DataAccess.Command.ExecuteNonQuery > 0
+        DataAccess.Connection.Close()
         If Execute = True Then
             MessageBox.Show("Record Sucessfully Updated", Application.ProductName)
             '//Enable and Disable Control //
@@ -277,6 +282,7 @@ Public Class frmTeacher
         DataAccess.Command.Parameters.Add(New SqlParameter("@TeacherID", lblTeacherID.Text))
 
         Dim Execute As Boolean = DataAccess.Command.ExecuteNonQuery() > 0
+        DataAccess.Connection.Close()
         If Execute = True Then
             MessageBox.Show("Record Deleted Sucessfully", Application.ProductName)
             LoadTeachers()

@@ -87,6 +87,7 @@ Public Class CourseClassSchoolTests
 
     <Fact>
     Public Sub ClassScreenListsAddsEditsDeletes()
+        AllowOneConnection()
         Dim form As frmClass = SMS.My.MyProject.Forms.frmClass
         form.Show()
         Try

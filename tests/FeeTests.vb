@@ -6,6 +6,7 @@ Public Class FeeTests
 
     <Fact>
     Public Sub AddEditDeleteFee()
+        AllowOneConnection()
         Scalar("INSERT INTO tblFee (StudentID, StudentName, CourseID, SchoolFeePerTerm, AmountPaid, PaymentDate) VALUES (1, @p0, 1, 100, 100, @p1)", "Paid Today", Date.Today)
         Dim form As frmFeeDetails = SMS.My.MyProject.Forms.frmFeeDetails
         form.Show()

@@ -72,6 +72,14 @@ Public Module Harness
         Return login
     End Function
 
+    ''' <summary>
+    ''' Leaves SMS one pooled connection, so a connection that a screen leaves open makes its next
+    ''' open time out.
+    ''' </summary>
+    Public Sub AllowOneConnection()
+        AppData.DataAccess.ConnectionString &= ";Max Pool Size=1;Connect Timeout=2"
+    End Sub
+
     Public Function Scalar(sql As String, ParamArray values As Object()) As Object
         Using connection As New SqlConnection(AppData.DataAccess.ConnectionString)
             connection.Open()

@@ -6,6 +6,7 @@ Public Class StudentTests
 
     <Fact>
     Public Sub OpenListsStudentsAndAddInsertsOne()
+        AllowOneConnection()
         Scalar("INSERT INTO tblStudent (FirstName, LastName, Gender, BirthDate, GuardianName) VALUES (@p0, 'Turing', 'M', '2010-06-23', 'Ethel')", "Alan")
         Dim form As frmStudents = SMS.My.MyProject.Forms.frmStudents
         ' Load stops where LoadStudentForm binds the boxes through hidden property names; the start

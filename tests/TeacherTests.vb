@@ -6,6 +6,7 @@ Public Class TeacherTests
 
     <Fact>
     Public Sub AddEditDeleteTeacher()
+        AllowOneConnection()
         Dim form As frmTeacher = SMS.My.MyProject.Forms.frmTeacher
         form.Show()
         Try

@@ -2,6 +2,7 @@ Public Class UserTests
 
     Public Sub New()
         Connect()
+        AllowOneConnection()
     End Sub
 
     Private Shared Function CanSignIn(name As String, password As String) As Boolean
