@@ -296,7 +296,7 @@ Public Class frmFeeDetails
         AppData.DataAccess.Command.CommandText = "spSaveFeeDetails"
         AppData.DataAccess.Command.CommandType = CommandType.StoredProcedure
         AppData.DataAccess.Command.Parameters.Add(New SqlParameter("@FeeID", Me.lblFeeID.Text))
-        AppData.DataAccess.Command.Parameters.Add(New SqlParameter("@StudentID", AppData.DataAccess.RowIndex))
+        AppData.DataAccess.Command.Parameters.Add(New SqlParameter("@StudentID", Me.lblStudentID.Text))
         AppData.DataAccess.Command.Parameters.Add(New SqlParameter("@StudentName", Me.txtStudentName.Text))
         AppData.DataAccess.Command.Parameters.Add(New SqlParameter("@FormName", Me.txtFormName.Text))
         AppData.DataAccess.Command.Parameters.Add(New SqlParameter("@Term", Me.txtTerm.Text))

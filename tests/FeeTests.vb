@@ -11,6 +11,14 @@ Public Class FeeTests
         Dim form As frmFeeDetails = SMS.My.MyProject.Forms.frmFeeDetails
         form.Show()
         Try
+            ' Saving an edit keeps the fee's student.
+            Dim paidToday As Integer = CInt(Scalar("SELECT FeeID FROM tblFee WHERE StudentName = @p0", "Paid Today"))
+            SelectRow(form.grdFee, paidToday)
+            form.btnEdit.PerformClick()
+            form.btnSave.PerformClick()
+            Assert.Equal("Fee details updated successfully", Messages.Last())
+            Assert.Equal(1, CInt(Scalar("SELECT StudentID FROM tblFee WHERE FeeID = @p0", paidToday)))
+
             form.btnAdd.PerformClick()
             form.txtStudentName.Text = "Ada Lovelace"
             form.txtFormName.Text = "Form 2"
@@ -26,7 +34,7 @@ Public Class FeeTests
             Dim feeId As Integer = CInt(row("FeeID"))
 
             form.btnLoad.PerformClick()
-            SelectRow(form.grdFee, CInt(Scalar("SELECT FeeID FROM tblFee WHERE StudentName = @p0", "Paid Today")))
+            SelectRow(form.grdFee, paidToday)
             Assert.Equal(Date.Today, form.dtpPaymentDate.Value.Date)
             SelectRow(form.grdFee, feeId)
             Assert.Equal("Term 1", form.txtTerm.Text)
