@@ -269,18 +269,22 @@ Public Class frmFeeDetails
 
         ' ExecuteNonQuery returns the rows affected, or -1 when the procedure reports no count, so
         ' that case also shows the failure message.
-        If AppData.DataAccess.Command.ExecuteNonQuery() > 0 Then
+        Try
+            If AppData.DataAccess.Command.ExecuteNonQuery() > 0 Then
+                AppData.DataAccess.Connection.Close()
+                MessageBox.Show("Fee details saved successfully", Application.ProductName)
+                Call BrowseMode()
+                Call DisableTextBoxes()
+                ' Only LoadFees runs here. The field bindings that Add cleared stay off until Load is
+                ' pressed.
+                Call LoadFees()
+            Else
+                AppData.DataAccess.Connection.Close()
+                MessageBox.Show("Record not updated successfully", Application.ProductName)
+            End If
+        Finally
             AppData.DataAccess.Connection.Close()
-            MessageBox.Show("Fee details saved successfully", Application.ProductName)
-            Call BrowseMode()
-            Call DisableTextBoxes()
-            ' Only LoadFees runs here. The field bindings that Add cleared stay off until Load is
-            ' pressed.
-            Call LoadFees()
-        Else
-            AppData.DataAccess.Connection.Close()
-            MessageBox.Show("Record not updated successfully", Application.ProductName)
-        End If
+        End Try
 
     End Sub
 
@@ -304,8 +308,11 @@ Public Class frmFeeDetails
         AppData.DataAccess.Command.Parameters.Add(New SqlParameter("@SchoolFeePerTerm", Me.txtSchoolFeePerTerm.Text))
         AppData.DataAccess.Command.Parameters.Add(New SqlParameter("@AmountPaid", Me.txtAmountPaid.Text))
         AppData.DataAccess.Command.Parameters.Add(New SqlParameter("@PaymentDate", Me.dtpPaymentDate.Value))
-        intResponse = AppData.DataAccess.Command.ExecuteNonQuery()
-        AppData.DataAccess.Connection.Close()
+        Try
+            intResponse = AppData.DataAccess.Command.ExecuteNonQuery()
+        Finally
+            AppData.DataAccess.Connection.Close()
+        End Try
 
         If intResponse > 0 Then
 
@@ -336,17 +343,21 @@ Public Class frmFeeDetails
 
         ' The row removed is the one whose FeeID lblFeeID currently shows.
         AppData.DataAccess.Command.Parameters.Add(New SqlParameter("@FeeID", Me.lblFeeID.Text))
-        If AppData.DataAccess.Command.ExecuteNonQuery() > 0 Then
+        Try
+            If AppData.DataAccess.Command.ExecuteNonQuery() > 0 Then
+                AppData.DataAccess.Connection.Close()
+                MessageBox.Show("Fee details deleted successfully", Application.ProductName)
+                Call LoadFees()
+
+            Else
+
+                AppData.DataAccess.Connection.Close()
+                MessageBox.Show("Record not updated successfully", Application.ProductName)
+
+            End If
+        Finally
             AppData.DataAccess.Connection.Close()
-            MessageBox.Show("Fee details deleted successfully", Application.ProductName)
-            Call LoadFees()
-
-        Else
-
-            AppData.DataAccess.Connection.Close()
-            MessageBox.Show("Record not updated successfully", Application.ProductName)
-
-        End If
+        End Try
 
     End Sub
 

@@ -141,8 +141,11 @@ Partial Public Class frmMarks
         AppData.DataAccess.Adapter = New SqlDataAdapter(AppData.DataAccess.Command)
         ' Clearing first makes the fill replace the rows instead of adding to them.
         DsMark1.tblMark.Clear()
-        AppData.DataAccess.Adapter.Fill(DsMark1.tblMark)
-        AppData.DataAccess.Connection.Close()
+        Try
+            AppData.DataAccess.Adapter.Fill(DsMark1.tblMark)
+        Finally
+            AppData.DataAccess.Connection.Close()
+        End Try
         ' This is reassigned because Clear sets the grid's source to Nothing.
         grdMark.DataSource = DsMark1.tblMark
     End Sub
@@ -156,8 +159,11 @@ Partial Public Class frmMarks
         AppData.DataAccess.Command.CommandType = CommandType.StoredProcedure
         AppData.DataAccess.Adapter = New SqlDataAdapter(AppData.DataAccess.Command)
         DsMark1.tblMark.Clear()
-        AppData.DataAccess.Adapter.Fill(DsMark1.tblMark)
-        AppData.DataAccess.Connection.Close()
+        Try
+            AppData.DataAccess.Adapter.Fill(DsMark1.tblMark)
+        Finally
+            AppData.DataAccess.Connection.Close()
+        End Try
         grdMark.DataSource = DsMark1.tblMark
         ' A property can hold only one binding, so the old bindings are removed before they are
         ' added again.
@@ -186,18 +192,22 @@ Partial Public Class frmMarks
         AppData.DataAccess.Command.Parameters.Add(New SqlParameter(ResourceStrings.ResourceStrings.fZh1ZVmdD2(11462), txtStudentMark.Text))
         ' ExecuteNonQuery returns the number of affected rows, or -1 when the procedure reports no
         ' counts. Both 0 and -1 fall through to the failure message.
-        If AppData.DataAccess.Command.ExecuteNonQuery() > 0 Then
+        Try
+            If AppData.DataAccess.Command.ExecuteNonQuery() > 0 Then
+                AppData.DataAccess.Connection.Close()
+                MessageBox.Show(ResourceStrings.ResourceStrings.fZh1ZVmdD2(247844), Application.ProductName)
+                Call formatbtnEnable()
+                Call dataTextBoxDisable()
+                ' Only the grid is refilled. Add removed the detail bindings, so the boxes stay
+                ' unbound until Load runs dataBinding.
+                Call LoadDataGrid()
+                Exit Sub
+            End If
             AppData.DataAccess.Connection.Close()
-            MessageBox.Show(ResourceStrings.ResourceStrings.fZh1ZVmdD2(247844), Application.ProductName)
-            Call formatbtnEnable()
-            Call dataTextBoxDisable()
-            ' Only the grid is refilled. Add removed the detail bindings, so the boxes stay
-            ' unbound until Load runs dataBinding.
-            Call LoadDataGrid()
-            Exit Sub
-        End If
-        AppData.DataAccess.Connection.Close()
-        MessageBox.Show(ResourceStrings.ResourceStrings.fZh1ZVmdD2(247896), Application.ProductName)
+            MessageBox.Show(ResourceStrings.ResourceStrings.fZh1ZVmdD2(247896), Application.ProductName)
+        Finally
+            AppData.DataAccess.Connection.Close()
+        End Try
     End Sub
 
     Private Sub UpdateMark()
@@ -214,16 +224,20 @@ Partial Public Class frmMarks
         AppData.DataAccess.Command.Parameters.Add(New SqlParameter(ResourceStrings.ResourceStrings.fZh1ZVmdD2(3652), txtCourseName.Text))
         AppData.DataAccess.Command.Parameters.Add(New SqlParameter(ResourceStrings.ResourceStrings.fZh1ZVmdD2(7918), txtStudentName.Text))
         AppData.DataAccess.Command.Parameters.Add(New SqlParameter(ResourceStrings.ResourceStrings.fZh1ZVmdD2(11462), txtStudentMark.Text))
-        If AppData.DataAccess.Command.ExecuteNonQuery() > 0 Then
+        Try
+            If AppData.DataAccess.Command.ExecuteNonQuery() > 0 Then
+                AppData.DataAccess.Connection.Close()
+                MessageBox.Show(ResourceStrings.ResourceStrings.fZh1ZVmdD2(247988), Application.ProductName)
+                Call formatbtnEnable()
+                Call dataTextBoxDisable()
+                Call LoadDataGrid()
+            Else
+                AppData.DataAccess.Connection.Close()
+                MessageBox.Show(ResourceStrings.ResourceStrings.fZh1ZVmdD2(247896), Application.ProductName)
+            End If
+        Finally
             AppData.DataAccess.Connection.Close()
-            MessageBox.Show(ResourceStrings.ResourceStrings.fZh1ZVmdD2(247988), Application.ProductName)
-            Call formatbtnEnable()
-            Call dataTextBoxDisable()
-            Call LoadDataGrid()
-        Else
-            AppData.DataAccess.Connection.Close()
-            MessageBox.Show(ResourceStrings.ResourceStrings.fZh1ZVmdD2(247896), Application.ProductName)
-        End If
+        End Try
     End Sub
 
     Private Sub deleteMark()
@@ -237,8 +251,11 @@ Partial Public Class frmMarks
         ' After Add or Clear, the label is unbound and blank, so the procedure gets an empty
         ' string as the ID.
         AppData.DataAccess.Command.Parameters.Add(New SqlParameter(ResourceStrings.ResourceStrings.fZh1ZVmdD2(12442), lblMarkID.Text))
-        deleted = AppData.DataAccess.Command.ExecuteNonQuery() > 0
-        AppData.DataAccess.Connection.Close()
+        Try
+            deleted = AppData.DataAccess.Command.ExecuteNonQuery() > 0
+        Finally
+            AppData.DataAccess.Connection.Close()
+        End Try
         If deleted Then
             MessageBox.Show(ResourceStrings.ResourceStrings.fZh1ZVmdD2(248076), Application.ProductName)
             Call LoadDataGrid()

@@ -216,20 +216,24 @@ Public Class frmTeacher
 
         ' ExecuteNonQuery returns the number of rows affected; a procedure that turns off row
         ' counts returns -1, which lands on the failure message.
-        If DataAccess.Command.ExecuteNonQuery > 0 Then
-            DataAccess.Connection.Close()
-            MessageBox.Show("Record Inserted Sucessfully", Application.ProductName)
+        Try
+            If DataAccess.Command.ExecuteNonQuery > 0 Then
+                DataAccess.Connection.Close()
+                MessageBox.Show("Record Inserted Sucessfully", Application.ProductName)
 
-            '//Enable and Disable Control //
-            dbtn()
-            etxt()
-            ' Add removed the box bindings, and this refills only the grid, so the boxes stay
-            ' unbound until Load binds them again.
-            LoadTeachers()
-            Exit Sub
-        End If
-        DataAccess.Connection.Close()
-        MessageBox.Show("Record not Added", Application.ProductName)
+                '//Enable and Disable Control //
+                dbtn()
+                etxt()
+                ' Add removed the box bindings, and this refills only the grid, so the boxes stay
+                ' unbound until Load binds them again.
+                LoadTeachers()
+                Exit Sub
+            End If
+            DataAccess.Connection.Close()
+            MessageBox.Show("Record not Added", Application.ProductName)
+        Finally
+            DataAccess.Connection.Close()
+        End Try
     End Sub
 #End Region
 
@@ -252,8 +256,12 @@ Public Class frmTeacher
         DataAccess.Command.Parameters.Add(New SqlParameter("@courseid", txtCourseID.Text))
         DataAccess.Command.Parameters.Add(New SqlParameter("@coursename", txtCourseName.Text))
 
-        Dim Execute As Boolean = DataAccess.Command.ExecuteNonQuery > 0
-        DataAccess.Connection.Close()
+        Dim Execute As Boolean
+        Try
+            Execute = DataAccess.Command.ExecuteNonQuery > 0
+        Finally
+            DataAccess.Connection.Close()
+        End Try
         If Execute = True Then
             MessageBox.Show("Record Sucessfully Updated", Application.ProductName)
             '//Enable and Disable Control //
@@ -281,8 +289,12 @@ Public Class frmTeacher
         ' The row deleted is the one selected in the grid, taken from the bound label.
         DataAccess.Command.Parameters.Add(New SqlParameter("@TeacherID", lblTeacherID.Text))
 
-        Dim Execute As Boolean = DataAccess.Command.ExecuteNonQuery() > 0
-        DataAccess.Connection.Close()
+        Dim Execute As Boolean
+        Try
+            Execute = DataAccess.Command.ExecuteNonQuery() > 0
+        Finally
+            DataAccess.Connection.Close()
+        End Try
         If Execute = True Then
             MessageBox.Show("Record Deleted Sucessfully", Application.ProductName)
             LoadTeachers()

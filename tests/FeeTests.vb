@@ -50,6 +50,12 @@ Public Class FeeTests
             form.btnDelete.PerformClick()
             Assert.Equal("Fee details deleted successfully", Messages.Last())
             Assert.Equal(0L, Convert.ToInt64(Scalar("SELECT COUNT(*) FROM tblFee WHERE StudentName = @p0", "Ada Lovelace")))
+
+            ' A save the server refuses gives its connection back.
+            form.btnAdd.PerformClick()
+            form.txtAmountPaid.Text = "five hundred"
+            Assert.IsType(Of SqlClient.SqlException)(Record.Exception(Sub() form.btnSave.PerformClick()))
+            form.btnCancel.PerformClick()
         Finally
             form.Close()
         End Try

@@ -44,6 +44,7 @@ Public Class StartTests
 
     <Fact>
     Public Sub MarksScreenOpensAndSwitchesModes()
+        AllowOneConnection()
         Dim form As frmMarks = SMS.My.MyProject.Forms.frmMarks
         form.Show()
         Try
@@ -55,6 +56,10 @@ Public Class StartTests
             form.btnAdd.PerformClick()
             Assert.True(form.btnSave.Enabled)
             Assert.True(form.txtStudentMark.Enabled)
+            ' The load and each save stop at the server on a hidden procedure name, and each gives
+            ' its connection back.
+            Assert.IsType(Of SqlClient.SqlException)(Record.Exception(Sub() form.btnSave.PerformClick()))
+            Assert.IsType(Of SqlClient.SqlException)(Record.Exception(Sub() form.btnSave.PerformClick()))
             form.btnCancel.PerformClick()
             Assert.True(form.btnAdd.Enabled)
             Assert.False(form.txtStudentMark.Enabled)
