@@ -31,6 +31,8 @@ Public Class frmClass
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
         Call BrowseMode()
         Call DisableTextBoxes()
+        ' Add and Clear removed the bindings, so they are made again.
+        Call BindFields()
     End Sub
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
@@ -132,6 +134,7 @@ Public Class frmClass
             Call BrowseMode()
             Call DisableTextBoxes()
             Call LoadRecords()
+            Call BindFields()
         Else
             AppData.DataAccess.Connection.Close()
             MessageBox.Show("Record not saved", Application.ProductName)

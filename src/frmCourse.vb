@@ -32,6 +32,8 @@ Public Class frmCourse
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
         Call BrowseMode()
         Call DisableTextBoxes()
+        ' Add and Clear removed the bindings, so they are made again.
+        Call BindFields()
     End Sub
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
@@ -130,6 +132,7 @@ Public Class frmCourse
             Call BrowseMode()
             Call DisableTextBoxes()
             Call LoadRecords()
+            Call BindFields()
         Else
             MessageBox.Show("Record not saved", Application.ProductName)
         End If

@@ -60,6 +60,8 @@ Public Class frmFeeDetails
 
         Call BrowseMode()
         Call DisableTextBoxes()
+        ' Add and Clear removed the bindings, so they are made again for the row in the grid.
+        Call BindFields()
 
     End Sub
 
@@ -85,7 +87,7 @@ Public Class frmFeeDetails
 
         Call EntryMode()
 
-        ' The grid stays empty until LoadFees assigns FeeTable again. EntryMode leaves Load
+        ' The grid stays empty until Load or Cancel assigns FeeTable again. EntryMode leaves Load
         ' enabled for this.
         grdFee.DataSource = Nothing
 
@@ -275,9 +277,9 @@ Public Class frmFeeDetails
                 MessageBox.Show("Fee details saved successfully", Application.ProductName)
                 Call BrowseMode()
                 Call DisableTextBoxes()
-                ' Only LoadFees runs here. The field bindings that Add cleared stay off until Load is
-                ' pressed.
+                ' The field bindings that Add cleared are made again, as Load does.
                 Call LoadFees()
+                Call BindFields()
             Else
                 AppData.DataAccess.Connection.Close()
                 MessageBox.Show("Record not updated successfully", Application.ProductName)

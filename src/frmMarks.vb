@@ -198,9 +198,9 @@ Partial Public Class frmMarks
                 MessageBox.Show(ResourceStrings.ResourceStrings.fZh1ZVmdD2(247844), Application.ProductName)
                 Call formatbtnEnable()
                 Call dataTextBoxDisable()
-                ' Only the grid is refilled. Add removed the detail bindings, so the boxes stay
-                ' unbound until Load runs dataBinding.
+                ' Add removed the detail bindings, so they are made again, as Load does.
                 Call LoadDataGrid()
+                Call dataBinding()
                 Exit Sub
             End If
             AppData.DataAccess.Connection.Close()
@@ -248,8 +248,8 @@ Partial Public Class frmMarks
         AppData.DataAccess.Command.Connection = AppData.DataAccess.Connection
         AppData.DataAccess.Command.CommandText = ResourceStrings.ResourceStrings.fZh1ZVmdD2(251378)
         AppData.DataAccess.Command.CommandType = CommandType.StoredProcedure
-        ' After Add or Clear, the label is unbound and blank, so the procedure gets an empty
-        ' string as the ID.
+        ' After Add or Clear and then Cancel, the label is unbound and blank, so the procedure gets
+        ' an empty string as the ID.
         AppData.DataAccess.Command.Parameters.Add(New SqlParameter(ResourceStrings.ResourceStrings.fZh1ZVmdD2(12442), lblMarkID.Text))
         Try
             deleted = AppData.DataAccess.Command.ExecuteNonQuery() > 0

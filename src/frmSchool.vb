@@ -32,6 +32,8 @@ Public Class frmSchool
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
         Call BrowseMode()
         Call DisableTextBoxes()
+        ' Add and Clear removed the bindings, so they are made again.
+        Call BindFields()
     End Sub
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
@@ -150,6 +152,7 @@ Public Class frmSchool
             Call BrowseMode()
             Call DisableTextBoxes()
             Call LoadRecords()
+            Call BindFields()
         Else
             MessageBox.Show("Record not saved", Application.ProductName)
         End If

@@ -39,6 +39,8 @@ Public Class frmTeacher
         '//Enable and Disable Control //
         dbtn()
         etxt()
+        ' Add and Clear removed the box bindings, so they are made again for the row in the grid.
+        TeacherDatabind()
     End Sub
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
@@ -224,9 +226,9 @@ Public Class frmTeacher
                 '//Enable and Disable Control //
                 dbtn()
                 etxt()
-                ' Add removed the box bindings, and this refills only the grid, so the boxes stay
-                ' unbound until Load binds them again.
+                ' Add removed the box bindings, so they are made again, as Load does.
                 LoadTeachers()
+                TeacherDatabind()
                 Exit Sub
             End If
             DataAccess.Connection.Close()

@@ -27,6 +27,15 @@ Public Class CourseClassSchoolTests
             Assert.Equal("Record updated successfully", Messages.Last())
             Assert.Equal("F3", Scalar("SELECT ClassName FROM pf.tblCourse WHERE CourseID = @p0", id))
 
+            ' Cancel after Add binds the boxes again, so an edit is written to the course shown.
+            form.btnAdd.PerformClick()
+            form.btnCancel.PerformClick()
+            Dim shown As String = form.lblCourseID.Text
+            form.btnEdit.PerformClick()
+            form.txtClassName.Text = "F4"
+            form.btnSave.PerformClick()
+            Assert.Equal("F4", Scalar("SELECT ClassName FROM pf.tblCourse WHERE CourseID = @p0", shown))
+
             SelectRow(form.grdCourse, id)
             form.btnDelete.PerformClick()
             Assert.Equal("Record deleted successfully", Messages.Last())
@@ -56,6 +65,15 @@ Public Class CourseClassSchoolTests
             form.btnSave.PerformClick()
             Assert.Equal("Record updated successfully", Messages.Last())
             Assert.Equal("hill.example", Scalar("SELECT Website FROM tblSchool WHERE SchoolID = @p0", id))
+
+            ' Cancel after Add binds the boxes again, so an edit is written to the school shown.
+            form.btnAdd.PerformClick()
+            form.btnCancel.PerformClick()
+            Dim shown As String = form.lblSchoolID.Text
+            form.btnEdit.PerformClick()
+            form.txtLocation.Text = "South"
+            form.btnSave.PerformClick()
+            Assert.Equal("South", Scalar("SELECT Location FROM tblSchool WHERE SchoolID = @p0", shown))
 
             SelectRow(form.grdSchool, id)
             form.btnDelete.PerformClick()
@@ -105,6 +123,9 @@ Public Class CourseClassSchoolTests
             Assert.Equal("Record updated successfully", Messages.Last())
             Assert.Equal("Form 4C", Scalar("SELECT ClassName FROM tblClass WHERE ClassID = @p0", id))
 
+            ' Cancel after Add binds the boxes again, so Delete still removes the class shown.
+            form.btnAdd.PerformClick()
+            form.btnCancel.PerformClick()
             form.btnDelete.PerformClick()
             Assert.Equal("Record deleted successfully", Messages.Last())
             Assert.Equal(0L, Convert.ToInt64(Scalar("SELECT COUNT(*) FROM tblClass WHERE ClassID = @p0", id)))

@@ -51,11 +51,16 @@ Public Class FeeTests
             Assert.Equal("Fee details deleted successfully", Messages.Last())
             Assert.Equal(0L, Convert.ToInt64(Scalar("SELECT COUNT(*) FROM tblFee WHERE StudentName = @p0", "Ada Lovelace")))
 
-            ' A save the server refuses gives its connection back.
+            ' A save the server refuses gives its connection back, and Cancel after Add binds the
+            ' boxes again, so Delete removes the fee they show.
             form.btnAdd.PerformClick()
             form.txtAmountPaid.Text = "five hundred"
             Assert.IsType(Of SqlClient.SqlException)(Record.Exception(Sub() form.btnSave.PerformClick()))
             form.btnCancel.PerformClick()
+            Dim shown As String = form.lblFeeID.Text
+            form.btnDelete.PerformClick()
+            Assert.Equal("Fee details deleted successfully", Messages.Last())
+            Assert.Equal(0L, Convert.ToInt64(Scalar("SELECT COUNT(*) FROM tblFee WHERE FeeID = @p0", shown)))
         Finally
             form.Close()
         End Try

@@ -30,6 +30,9 @@ Public Class TeacherTests
             Assert.Equal("Record Sucessfully Updated", Messages.Last())
             Assert.Equal("555-0199", Scalar("SELECT PhoneNo FROM tblTeacher WHERE TeacherID = @p0", id))
 
+            ' Cancel after Add binds the boxes again, so Delete still removes the teacher shown.
+            form.btnAdd.PerformClick()
+            form.btnCancel.PerformClick()
             form.btnDelete.PerformClick()
             Assert.Equal("Record Deleted Sucessfully", Messages.Last())
             Assert.Equal(0L, Convert.ToInt64(Scalar("SELECT COUNT(*) FROM tblTeacher WHERE TeacherID = @p0", id)))
