@@ -45,6 +45,8 @@ Public Class frmClass
 
     Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click
         Call EntryMode()
+        ' Nothing can be entered after Clear, so there is nothing to save.
+        btnSave.Enabled = False
         grdClass.DataSource = Nothing
         Call ClearFields()
     End Sub

@@ -86,6 +86,8 @@ Public Class frmFeeDetails
     Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click
 
         Call EntryMode()
+        ' Nothing can be entered after Clear, so there is nothing to save.
+        btnSave.Enabled = False
 
         ' The grid stays empty until Load or Cancel assigns FeeTable again. EntryMode leaves Load
         ' enabled for this.

@@ -42,8 +42,7 @@ Partial Public Class frmMarks
 
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
-        ' This depends on Add or Edit having set the flag. Clear does not set it, so Save after
-        ' Clear reuses whichever mode ran last.
+        ' This depends on Add or Edit having set the flag.
         If AppData.DataAccess.IsAuthenticated = True Then
             Call addMark()
         Else
@@ -53,6 +52,8 @@ Partial Public Class frmMarks
 
     Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click
         Call formatbtnDisable()
+        ' Nothing can be entered after Clear, so there is nothing to save.
+        btnSave.Enabled = False
         ' Detaching the grid empties it until Load reassigns the table.
         grdMark.DataSource = Nothing
         Call clearData()

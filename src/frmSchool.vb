@@ -46,6 +46,8 @@ Public Class frmSchool
 
     Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click
         Call EntryMode()
+        ' Nothing can be entered after Clear, so there is nothing to save.
+        btnSave.Enabled = False
         grdSchool.DataSource = Nothing
         Call ClearFields()
     End Sub

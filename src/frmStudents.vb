@@ -72,6 +72,8 @@ Partial Public Class frmStudents
 
     Private Sub HandleReset(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click
         SetButtonStates()
+        ' Nothing can be entered after Clear, so there is nothing to save.
+        btnSave.Enabled = False
         ' The grid is detached before the fields are cleared, so no row stays on screen after a
         ' reset.
         grdStudent.DataSource = Nothing

@@ -55,6 +55,8 @@ Public Class frmTeacher
 
     Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click
         ebtn()
+        ' Nothing can be entered after Clear, so there is nothing to save.
+        btnSave.Enabled = False
         ' Only the grid is detached here; the boxes are cleared next. Load stays enabled so the
         ' list can be brought back.
         grdTeacher.DataSource = Nothing

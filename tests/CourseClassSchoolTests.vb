@@ -40,6 +40,12 @@ Public Class CourseClassSchoolTests
             form.btnDelete.PerformClick()
             Assert.Equal("Record deleted successfully", Messages.Last())
             Assert.Equal(0L, Convert.ToInt64(Scalar("SELECT COUNT(*) FROM pf.tblCourse WHERE CourseID = @p0", id)))
+
+            ' Clear leaves nothing to save.
+            Dim shownMessages As Integer = Messages.Count
+            form.btnClear.PerformClick()
+            form.btnSave.PerformClick()
+            Assert.Equal(shownMessages, Messages.Count)
         Finally
             form.Close()
         End Try
@@ -79,6 +85,12 @@ Public Class CourseClassSchoolTests
             form.btnDelete.PerformClick()
             Assert.Equal("Record deleted successfully", Messages.Last())
             Assert.Equal(0L, Convert.ToInt64(Scalar("SELECT COUNT(*) FROM tblSchool WHERE SchoolID = @p0", id)))
+
+            ' Clear leaves nothing to save.
+            Dim shownMessages As Integer = Messages.Count
+            form.btnClear.PerformClick()
+            form.btnSave.PerformClick()
+            Assert.Equal(shownMessages, Messages.Count)
         Finally
             form.Close()
         End Try
@@ -129,6 +141,12 @@ Public Class CourseClassSchoolTests
             form.btnDelete.PerformClick()
             Assert.Equal("Record deleted successfully", Messages.Last())
             Assert.Equal(0L, Convert.ToInt64(Scalar("SELECT COUNT(*) FROM tblClass WHERE ClassID = @p0", id)))
+
+            ' Clear leaves nothing to save.
+            Dim classes As Object = Scalar("SELECT COUNT(*) FROM tblClass")
+            form.btnClear.PerformClick()
+            form.btnSave.PerformClick()
+            Assert.Equal(classes, Scalar("SELECT COUNT(*) FROM tblClass"))
         Finally
             form.Close()
         End Try

@@ -61,6 +61,12 @@ Public Class FeeTests
             form.btnDelete.PerformClick()
             Assert.Equal("Fee details deleted successfully", Messages.Last())
             Assert.Equal(0L, Convert.ToInt64(Scalar("SELECT COUNT(*) FROM tblFee WHERE FeeID = @p0", shown)))
+
+            ' Clear leaves nothing to save.
+            Dim fees As Object = Scalar("SELECT COUNT(*) FROM tblFee")
+            form.btnClear.PerformClick()
+            form.btnSave.PerformClick()
+            Assert.Equal(fees, Scalar("SELECT COUNT(*) FROM tblFee"))
         Finally
             form.Close()
         End Try

@@ -63,6 +63,10 @@ Public Class StartTests
             form.btnCancel.PerformClick()
             Assert.True(form.btnAdd.Enabled)
             Assert.False(form.txtStudentMark.Enabled)
+
+            ' Clear leaves nothing to save.
+            form.btnClear.PerformClick()
+            form.btnSave.PerformClick()
         Finally
             form.Close()
         End Try

@@ -33,6 +33,12 @@ Public Class StudentTests
             form.btnDelete.PerformClick()
             Assert.Equal("Are you sure to Delete?", Messages.Last())
             Assert.Equal(1L, Convert.ToInt64(Scalar("SELECT COUNT(*) FROM tblStudent WHERE FirstName = @p0", "Katherine")))
+
+            ' Clear leaves nothing to save.
+            Dim students As Object = Scalar("SELECT COUNT(*) FROM tblStudent")
+            form.btnClear.PerformClick()
+            form.btnSave.PerformClick()
+            Assert.Equal(students, Scalar("SELECT COUNT(*) FROM tblStudent"))
         Finally
             form.Close()
         End Try

@@ -36,6 +36,12 @@ Public Class TeacherTests
             form.btnDelete.PerformClick()
             Assert.Equal("Record Deleted Sucessfully", Messages.Last())
             Assert.Equal(0L, Convert.ToInt64(Scalar("SELECT COUNT(*) FROM tblTeacher WHERE TeacherID = @p0", id)))
+
+            ' Clear leaves nothing to save.
+            Dim teachers As Object = Scalar("SELECT COUNT(*) FROM tblTeacher")
+            form.btnClear.PerformClick()
+            form.btnSave.PerformClick()
+            Assert.Equal(teachers, Scalar("SELECT COUNT(*) FROM tblTeacher"))
         Finally
             form.Close()
         End Try
