@@ -32,7 +32,10 @@ Public Class frmSchool
     Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
         Call BrowseMode()
         Call DisableTextBoxes()
-        ' Add and Clear removed the bindings, so they are made again.
+        ' What Edit typed went into the row's open edit when the boxes were validated; that edit is
+        ' cancelled so a later update does not write it. Add and Clear removed the bindings, so
+        ' they are made again.
+        Me.BindingContext(DsSchool1.tblSchool).CancelCurrentEdit()
         Call BindFields()
     End Sub
 

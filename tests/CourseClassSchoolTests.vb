@@ -27,7 +27,12 @@ Public Class CourseClassSchoolTests
             Assert.Equal("Record updated successfully", Messages.Last())
             Assert.Equal("F3", Scalar("SELECT ClassName FROM pf.tblCourse WHERE CourseID = @p0", id))
 
-            ' Cancel after Add binds the boxes again, so an edit is written to the course shown.
+            ' Cancel drops what Edit typed (validated as when the box loses focus), and after Add it
+            ' binds the boxes again, so an edit is written to the course shown and nothing else.
+            form.btnEdit.PerformClick()
+            form.txtCourseName.Text = "Chemistry"
+            form.ValidateChildren()
+            form.btnCancel.PerformClick()
             form.btnAdd.PerformClick()
             form.btnCancel.PerformClick()
             Dim shown As String = form.lblCourseID.Text
@@ -35,6 +40,7 @@ Public Class CourseClassSchoolTests
             form.txtClassName.Text = "F4"
             form.btnSave.PerformClick()
             Assert.Equal("F4", Scalar("SELECT ClassName FROM pf.tblCourse WHERE CourseID = @p0", shown))
+            Assert.Equal(0L, Convert.ToInt64(Scalar("SELECT COUNT(*) FROM pf.tblCourse WHERE CourseName = @p0", "Chemistry")))
 
             SelectRow(form.grdCourse, id)
             form.btnDelete.PerformClick()
@@ -72,7 +78,12 @@ Public Class CourseClassSchoolTests
             Assert.Equal("Record updated successfully", Messages.Last())
             Assert.Equal("hill.example", Scalar("SELECT Website FROM tblSchool WHERE SchoolID = @p0", id))
 
-            ' Cancel after Add binds the boxes again, so an edit is written to the school shown.
+            ' Cancel drops what Edit typed (validated as when the box loses focus), and after Add it
+            ' binds the boxes again, so an edit is written to the school shown and nothing else.
+            form.btnEdit.PerformClick()
+            form.txtSchoolName.Text = "Dale School"
+            form.ValidateChildren()
+            form.btnCancel.PerformClick()
             form.btnAdd.PerformClick()
             form.btnCancel.PerformClick()
             Dim shown As String = form.lblSchoolID.Text
@@ -80,6 +91,7 @@ Public Class CourseClassSchoolTests
             form.txtLocation.Text = "South"
             form.btnSave.PerformClick()
             Assert.Equal("South", Scalar("SELECT Location FROM tblSchool WHERE SchoolID = @p0", shown))
+            Assert.Equal(0L, Convert.ToInt64(Scalar("SELECT COUNT(*) FROM tblSchool WHERE SchoolName = @p0", "Dale School")))
 
             SelectRow(form.grdSchool, id)
             form.btnDelete.PerformClick()
