@@ -64,7 +64,7 @@ Public Class StartTests
             Assert.True(form.btnAdd.Enabled)
             Assert.False(form.txtStudentMark.Enabled)
 
-            ' Clear leaves nothing to save.
+            ' Clear leaves nothing to save, so Save does not reach the server.
             form.btnClear.PerformClick()
             form.btnSave.PerformClick()
         Finally
