@@ -20,13 +20,13 @@ Public Class frmChangePassword
         DataAccess.Command.Parameters.Add(New SqlParameter("@OldPassword", txtCurrentPassword.Text))
         DataAccess.Command.Parameters.Add(New SqlParameter("@NewPassword", txtNewPassword.Text))
 
-        If DataAccess.Command.ExecuteNonQuery() > 0 Then
-            DataAccess.Connection.Close()
+        Dim changed As Boolean = DataAccess.Command.ExecuteNonQuery() > 0
+        DataAccess.Connection.Close()
+        If changed Then
             DataAccess.Password = txtNewPassword.Text
             MessageBox.Show("Password changed successfully", Application.ProductName)
             Me.Close()
         Else
-            DataAccess.Connection.Close()
             MessageBox.Show("The current password is wrong", Application.ProductName)
         End If
     End Sub

@@ -130,15 +130,15 @@ Public Class frmClass
         AppData.DataAccess.Command.CommandText = "spClassInsert"
         AppData.DataAccess.Command.CommandType = CommandType.StoredProcedure
         AppData.DataAccess.Command.Parameters.Add(New SqlParameter("@ClassName", txtClassName.Text))
-        If AppData.DataAccess.Command.ExecuteNonQuery() > 0 Then
-            AppData.DataAccess.Connection.Close()
+        Dim inserted As Boolean = AppData.DataAccess.Command.ExecuteNonQuery() > 0
+        AppData.DataAccess.Connection.Close()
+        If inserted Then
             MessageBox.Show("Record inserted successfully", Application.ProductName)
             Call BrowseMode()
             Call DisableTextBoxes()
             Call LoadRecords()
             Call BindFields()
         Else
-            AppData.DataAccess.Connection.Close()
             MessageBox.Show("Record not saved", Application.ProductName)
         End If
     End Sub
@@ -153,14 +153,14 @@ Public Class frmClass
         AppData.DataAccess.Command.CommandType = CommandType.StoredProcedure
         AppData.DataAccess.Command.Parameters.Add(New SqlParameter("@ClassID", lblClassID.Text))
         AppData.DataAccess.Command.Parameters.Add(New SqlParameter("@ClassName", txtClassName.Text))
-        If AppData.DataAccess.Command.ExecuteNonQuery() > 0 Then
-            AppData.DataAccess.Connection.Close()
+        Dim updated As Boolean = AppData.DataAccess.Command.ExecuteNonQuery() > 0
+        AppData.DataAccess.Connection.Close()
+        If updated Then
             MessageBox.Show("Record updated successfully", Application.ProductName)
             Call BrowseMode()
             Call DisableTextBoxes()
             Call LoadRecords()
         Else
-            AppData.DataAccess.Connection.Close()
             MessageBox.Show("Record not saved", Application.ProductName)
         End If
     End Sub
@@ -173,12 +173,12 @@ Public Class frmClass
         AppData.DataAccess.Command.CommandText = "spClassDelete"
         AppData.DataAccess.Command.CommandType = CommandType.StoredProcedure
         AppData.DataAccess.Command.Parameters.Add(New SqlParameter("@ClassID", lblClassID.Text))
-        If AppData.DataAccess.Command.ExecuteNonQuery() > 0 Then
-            AppData.DataAccess.Connection.Close()
+        Dim deleted As Boolean = AppData.DataAccess.Command.ExecuteNonQuery() > 0
+        AppData.DataAccess.Connection.Close()
+        If deleted Then
             MessageBox.Show("Record deleted successfully", Application.ProductName)
             Call LoadRecords()
         Else
-            AppData.DataAccess.Connection.Close()
             MessageBox.Show("Record not saved", Application.ProductName)
         End If
     End Sub

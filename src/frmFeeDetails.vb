@@ -273,22 +273,21 @@ Public Class frmFeeDetails
 
         ' ExecuteNonQuery returns the rows affected, or -1 when the procedure reports no count, so
         ' that case also shows the failure message.
+        Dim saved As Boolean
         Try
-            If AppData.DataAccess.Command.ExecuteNonQuery() > 0 Then
-                AppData.DataAccess.Connection.Close()
-                MessageBox.Show("Fee details saved successfully", Application.ProductName)
-                Call BrowseMode()
-                Call DisableTextBoxes()
-                ' The field bindings that Add cleared are made again, as Load does.
-                Call LoadFees()
-                Call BindFields()
-            Else
-                AppData.DataAccess.Connection.Close()
-                MessageBox.Show("Record not updated successfully", Application.ProductName)
-            End If
+            saved = AppData.DataAccess.Command.ExecuteNonQuery() > 0
         Finally
             AppData.DataAccess.Connection.Close()
         End Try
+        If saved Then
+            MessageBox.Show("Fee details saved successfully", Application.ProductName)
+            Call BrowseMode()
+            Call DisableTextBoxes()
+            ' BindFields fills FeeTable again and makes the field bindings that Add cleared.
+            Call BindFields()
+        Else
+            MessageBox.Show("Record not updated successfully", Application.ProductName)
+        End If
 
     End Sub
 
@@ -347,21 +346,21 @@ Public Class frmFeeDetails
 
         ' The row removed is the one whose FeeID lblFeeID currently shows.
         AppData.DataAccess.Command.Parameters.Add(New SqlParameter("@FeeID", Me.lblFeeID.Text))
+        Dim deleted As Boolean
         Try
-            If AppData.DataAccess.Command.ExecuteNonQuery() > 0 Then
-                AppData.DataAccess.Connection.Close()
-                MessageBox.Show("Fee details deleted successfully", Application.ProductName)
-                Call LoadFees()
-
-            Else
-
-                AppData.DataAccess.Connection.Close()
-                MessageBox.Show("Record not updated successfully", Application.ProductName)
-
-            End If
+            deleted = AppData.DataAccess.Command.ExecuteNonQuery() > 0
         Finally
             AppData.DataAccess.Connection.Close()
         End Try
+        If deleted Then
+            MessageBox.Show("Fee details deleted successfully", Application.ProductName)
+            Call LoadFees()
+
+        Else
+
+            MessageBox.Show("Record not updated successfully", Application.ProductName)
+
+        End If
 
     End Sub
 

@@ -193,22 +193,21 @@ Partial Public Class frmMarks
         AppData.DataAccess.Command.Parameters.Add(New SqlParameter(ResourceStrings.ResourceStrings.fZh1ZVmdD2(11462), txtStudentMark.Text))
         ' ExecuteNonQuery returns the number of affected rows, or -1 when the procedure reports no
         ' counts. Both 0 and -1 fall through to the failure message.
+        Dim added As Boolean
         Try
-            If AppData.DataAccess.Command.ExecuteNonQuery() > 0 Then
-                AppData.DataAccess.Connection.Close()
-                MessageBox.Show(ResourceStrings.ResourceStrings.fZh1ZVmdD2(247844), Application.ProductName)
-                Call formatbtnEnable()
-                Call dataTextBoxDisable()
-                ' Add removed the detail bindings, so they are made again, as Load does.
-                Call LoadDataGrid()
-                Call dataBinding()
-                Exit Sub
-            End If
-            AppData.DataAccess.Connection.Close()
-            MessageBox.Show(ResourceStrings.ResourceStrings.fZh1ZVmdD2(247896), Application.ProductName)
+            added = AppData.DataAccess.Command.ExecuteNonQuery() > 0
         Finally
             AppData.DataAccess.Connection.Close()
         End Try
+        If added Then
+            MessageBox.Show(ResourceStrings.ResourceStrings.fZh1ZVmdD2(247844), Application.ProductName)
+            Call formatbtnEnable()
+            Call dataTextBoxDisable()
+            ' dataBinding fills the table again and makes the detail bindings that Add removed.
+            Call dataBinding()
+            Exit Sub
+        End If
+        MessageBox.Show(ResourceStrings.ResourceStrings.fZh1ZVmdD2(247896), Application.ProductName)
     End Sub
 
     Private Sub UpdateMark()
@@ -225,20 +224,20 @@ Partial Public Class frmMarks
         AppData.DataAccess.Command.Parameters.Add(New SqlParameter(ResourceStrings.ResourceStrings.fZh1ZVmdD2(3652), txtCourseName.Text))
         AppData.DataAccess.Command.Parameters.Add(New SqlParameter(ResourceStrings.ResourceStrings.fZh1ZVmdD2(7918), txtStudentName.Text))
         AppData.DataAccess.Command.Parameters.Add(New SqlParameter(ResourceStrings.ResourceStrings.fZh1ZVmdD2(11462), txtStudentMark.Text))
+        Dim updated As Boolean
         Try
-            If AppData.DataAccess.Command.ExecuteNonQuery() > 0 Then
-                AppData.DataAccess.Connection.Close()
-                MessageBox.Show(ResourceStrings.ResourceStrings.fZh1ZVmdD2(247988), Application.ProductName)
-                Call formatbtnEnable()
-                Call dataTextBoxDisable()
-                Call LoadDataGrid()
-            Else
-                AppData.DataAccess.Connection.Close()
-                MessageBox.Show(ResourceStrings.ResourceStrings.fZh1ZVmdD2(247896), Application.ProductName)
-            End If
+            updated = AppData.DataAccess.Command.ExecuteNonQuery() > 0
         Finally
             AppData.DataAccess.Connection.Close()
         End Try
+        If updated Then
+            MessageBox.Show(ResourceStrings.ResourceStrings.fZh1ZVmdD2(247988), Application.ProductName)
+            Call formatbtnEnable()
+            Call dataTextBoxDisable()
+            Call LoadDataGrid()
+        Else
+            MessageBox.Show(ResourceStrings.ResourceStrings.fZh1ZVmdD2(247896), Application.ProductName)
+        End If
     End Sub
 
     Private Sub deleteMark()

@@ -19,14 +19,14 @@ Public Class frmRegistration
         DataAccess.Command.Parameters.Add(New SqlParameter("@LoginName", txtLoginName.Text))
         DataAccess.Command.Parameters.Add(New SqlParameter("@Password", txtPassword.Text))
 
-        If DataAccess.Command.ExecuteNonQuery() > 0 Then
-            DataAccess.Connection.Close()
+        Dim registered As Boolean = DataAccess.Command.ExecuteNonQuery() > 0
+        DataAccess.Connection.Close()
+        If registered Then
             MessageBox.Show("User registered successfully", Application.ProductName)
             txtFullName.Text = ""
             txtLoginName.Text = ""
             txtPassword.Text = ""
         Else
-            DataAccess.Connection.Close()
             MessageBox.Show("User not registered", Application.ProductName)
         End If
     End Sub

@@ -67,21 +67,21 @@ Partial Public Class frmStudents
 
         ' ExecuteNonQuery returns the affected row count. Zero, or -1 when the procedure runs with
         ' SET NOCOUNT ON, leads to the failure message.
+        Dim saved As Boolean
         Try
-            If DataAccess.Command.ExecuteNonQuery > 0 Then
-                DataAccess.Connection.Close()
-                MessageBox.Show(ResourceStrings.ResourceStrings.GetString(247844), Application.ProductName)
-                Call RunRefreshStep(Me)
-                Call DisableEntryFields()
-                ' Reloads from the database so the grid shows the new row.
-                Call LoadStudents()
-            Else
-                DataAccess.Connection.Close()
-                MessageBox.Show(ResourceStrings.ResourceStrings.GetString(247896), Application.ProductName)
-            End If
+            saved = DataAccess.Command.ExecuteNonQuery > 0
         Finally
             DataAccess.Connection.Close()
         End Try
+        If saved Then
+            MessageBox.Show(ResourceStrings.ResourceStrings.GetString(247844), Application.ProductName)
+            Call RunRefreshStep(Me)
+            Call DisableEntryFields()
+            ' Reloads from the database so the grid shows the new row.
+            Call LoadStudents()
+        Else
+            MessageBox.Show(ResourceStrings.ResourceStrings.GetString(247896), Application.ProductName)
+        End If
     End Sub
 
     Private Sub UpdateStudent()
@@ -108,20 +108,20 @@ Partial Public Class frmStudents
 
         ' Zero rows affected means no student matched the ID, which gets the same failure message
         ' as an insert.
+        Dim updated As Boolean
         Try
-            If DataAccess.Command.ExecuteNonQuery > 0 Then
-                DataAccess.Connection.Close()
-                MessageBox.Show(ResourceStrings.ResourceStrings.GetString(247988), Application.ProductName)
-                Call SetActionButtonStates()
-                Call DisableEntryFields()
-                Call LoadStudents()
-            Else
-                DataAccess.Connection.Close()
-                MessageBox.Show(ResourceStrings.ResourceStrings.GetString(247896), Application.ProductName)
-            End If
+            updated = DataAccess.Command.ExecuteNonQuery > 0
         Finally
             DataAccess.Connection.Close()
         End Try
+        If updated Then
+            MessageBox.Show(ResourceStrings.ResourceStrings.GetString(247988), Application.ProductName)
+            Call SetActionButtonStates()
+            Call DisableEntryFields()
+            Call LoadStudents()
+        Else
+            MessageBox.Show(ResourceStrings.ResourceStrings.GetString(247896), Application.ProductName)
+        End If
     End Sub
 
     Private Sub DeleteStudent()
@@ -133,19 +133,19 @@ Partial Public Class frmStudents
         DataAccess.Command.CommandType = CommandType.StoredProcedure
         ' Deletes the student whose ID is shown in the bound label, that is, the current row.
         DataAccess.Command.Parameters.Add(New SqlParameter("@studentID", lblStudentID.Text))
+        Dim deleted As Boolean
         Try
-            If DataAccess.Command.ExecuteNonQuery > 0 Then
-                DataAccess.Connection.Close()
-                MessageBox.Show(ResourceStrings.ResourceStrings.GetString(248076), Application.ProductName)
-                ' Reloading drops the deleted row, and the bound fields then move to another row.
-                Call LoadStudents()
-            Else
-                DataAccess.Connection.Close()
-                MessageBox.Show(ResourceStrings.ResourceStrings.GetString(247896), Application.ProductName)
-            End If
+            deleted = DataAccess.Command.ExecuteNonQuery > 0
         Finally
             DataAccess.Connection.Close()
         End Try
+        If deleted Then
+            MessageBox.Show(ResourceStrings.ResourceStrings.GetString(248076), Application.ProductName)
+            ' Reloading drops the deleted row, and the bound fields then move to another row.
+            Call LoadStudents()
+        Else
+            MessageBox.Show(ResourceStrings.ResourceStrings.GetString(247896), Application.ProductName)
+        End If
     End Sub
 
 End Class

@@ -220,24 +220,23 @@ Public Class frmTeacher
 
         ' ExecuteNonQuery returns the number of rows affected; a procedure that turns off row
         ' counts returns -1, which lands on the failure message.
+        Dim inserted As Boolean
         Try
-            If DataAccess.Command.ExecuteNonQuery > 0 Then
-                DataAccess.Connection.Close()
-                MessageBox.Show("Record Inserted Sucessfully", Application.ProductName)
-
-                '//Enable and Disable Control //
-                dbtn()
-                etxt()
-                ' Add removed the box bindings, so they are made again, as Load does.
-                LoadTeachers()
-                TeacherDatabind()
-                Exit Sub
-            End If
-            DataAccess.Connection.Close()
-            MessageBox.Show("Record not Added", Application.ProductName)
+            inserted = DataAccess.Command.ExecuteNonQuery > 0
         Finally
             DataAccess.Connection.Close()
         End Try
+        If inserted Then
+            MessageBox.Show("Record Inserted Sucessfully", Application.ProductName)
+
+            '//Enable and Disable Control //
+            dbtn()
+            etxt()
+            ' TeacherDatabind fills the table again and makes the box bindings that Add removed.
+            TeacherDatabind()
+            Exit Sub
+        End If
+        MessageBox.Show("Record not Added", Application.ProductName)
     End Sub
 #End Region
 
