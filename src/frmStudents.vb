@@ -20,29 +20,29 @@ Partial Public Class frmStudents
     Friend WithEvents EmailDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents StudentData As dsStudent
 
-    Private Sub CloseForm(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
+    Private Sub btnClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClose.Click
         Me.Close()
     End Sub
 
-    Private Sub HandleFormLoad(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
-        ' This flag decides which branch HandleSaveClick takes, so it must be set before any save.
-        ' Load sets it True and HandleAddClick sets it False.
+    Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
+        ' This flag decides which branch btnSave_Click takes, so it must be set before any save.
+        ' Add sets it True and Edit sets it False.
         DataAccess.IsAuthenticated = True
         SetButtonStates()
-        RunStudentInit(Me)
+        RunEntryStep(Me)
         ClearFields()
         txtFirstName.Focus()
     End Sub
 
-    Private Sub HandleAddClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEdit.Click
-        ' With the flag False, the next save runs RunLoadStep instead of RunMaintenanceStep.
+    Private Sub btnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEdit.Click
+        ' With the flag False, the next save runs RunUpdateStep instead of RunInsertStep.
         DataAccess.IsAuthenticated = False
         SetButtonStates()
         EnableEntryFields()
         txtFirstName.Focus()
     End Sub
 
-    Private Sub HandleDeleteClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
+    Private Sub btnDelete_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDelete.Click
         Dim choose As Boolean
         ' Any answer other than Yes leaves the record untouched.
         choose = MessageBox.Show(MessageResource.Delet_Confirmation, Application.ProductName, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button1) = Windows.Forms.DialogResult.Yes
@@ -51,26 +51,26 @@ Partial Public Class frmStudents
         End If
     End Sub
 
-    Private Sub HandleCancelClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
+    Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
         SetActionButtonStates()
         DisableEntryFields()
 
     End Sub
 
-    Private Sub HandleSaveClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
+    Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         Dim choose As Boolean
         ' The save path depends only on this flag. Any other code that changes
         ' DataAccess.IsAuthenticated between load or add and save changes which step runs.
         choose = DataAccess.IsAuthenticated
         If choose Then
-            RunMaintenanceStep(Me)
+            RunInsertStep(Me)
         Else
-            RunLoadStep(Me)
+            RunUpdateStep(Me)
         End If
 
     End Sub
 
-    Private Sub HandleReset(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click
+    Private Sub btnClear_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnClear.Click
         SetButtonStates()
         ' Nothing can be entered after Clear, so there is nothing to save.
         btnSave.Enabled = False
@@ -82,13 +82,13 @@ Partial Public Class frmStudents
 
     End Sub
 
-    Private Sub HandleRefreshClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLoad.Click
-        RunRefreshStep(Me)
+    Private Sub btnLoad_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnLoad.Click
+        RunBrowseStep(Me)
         LoadStudents()
         LoadStudentForm()
     End Sub
 
-    Private Sub HandleEditClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub frmStudents_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         SetActionButtonStates()
         LoadStudents()
         LoadStudentForm()
@@ -208,23 +208,23 @@ Partial Public Class frmStudents
     ''' (flag True) or updates, Load and a finished insert return to browse mode, and the fields
     ''' are cleared before LoadStudentForm binds them again.
     ''' </summary>
-    Private Sub RunStudentInit(ByVal form As frmStudents)
+    Private Sub RunEntryStep(ByVal form As frmStudents)
         form.EnableEntryFields()
     End Sub
 
-    Private Sub RunMaintenanceStep(ByVal form As frmStudents)
+    Private Sub RunInsertStep(ByVal form As frmStudents)
         form.SaveNewStudent()
     End Sub
 
-    Private Sub RunLoadStep(ByVal form As frmStudents)
+    Private Sub RunUpdateStep(ByVal form As frmStudents)
         form.UpdateStudent()
     End Sub
 
-    Private Sub RunRefreshStep(ByVal form As frmStudents)
+    Private Sub RunBrowseStep(ByVal form As frmStudents)
         form.SetActionButtonStates()
     End Sub
 
-    Private Sub RunDataStep(ByVal form As frmStudents)
+    Private Sub RunClearStep(ByVal form As frmStudents)
         form.ClearFields()
     End Sub
 

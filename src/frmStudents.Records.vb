@@ -24,7 +24,7 @@ Partial Public Class frmStudents
         DataAccess.Connection.Close()
         grdStudent.DataSource = GetDataSet().tblStudent
         ' Runs after the grid is bound, so it sees the freshly loaded rows.
-        Call RunDataStep(Me)
+        Call RunClearStep(Me)
 
         'Bind data
         lblStudentID.DataBindings.Add(ResourceStrings.ResourceStrings.GetString(247800), GetDataSet().tblStudent, ResourceStrings.ResourceStrings.GetString(2658))
@@ -75,7 +75,7 @@ Partial Public Class frmStudents
         End Try
         If saved Then
             MessageBox.Show(ResourceStrings.ResourceStrings.GetString(247844), Application.ProductName)
-            Call RunRefreshStep(Me)
+            Call RunBrowseStep(Me)
             Call DisableEntryFields()
             ' Reloads from the database so the grid shows the new row.
             Call LoadStudents()
