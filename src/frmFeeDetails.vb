@@ -20,9 +20,9 @@ Public Class frmFeeDetails
 
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
 
-        ' This flag does not record a login here. Add sets it True and Edit sets it False, and
-        ' Save reads it to choose between inserting and updating.
-        AppData.DataAccess.IsAuthenticated = True
+        ' Add sets this flag True and Edit sets it False, and Save reads it to choose between
+        ' inserting and updating.
+        AppData.DataAccess.IsNewRecord = True
 
         Call EntryMode()
         Call EnableTextBoxes()
@@ -36,7 +36,7 @@ Public Class frmFeeDetails
 
         ' Fields are not cleared, so the boxes still show the bound row and lblFeeID keeps the
         ' FeeID used by the update.
-        AppData.DataAccess.IsAuthenticated = False
+        AppData.DataAccess.IsNewRecord = False
 
         Call EntryMode()
         Call EnableTextBoxes()
@@ -69,9 +69,7 @@ Public Class frmFeeDetails
 
         ' True means the entry came from Add, so spInsertFeeDetails runs. Otherwise
         ' spSaveFeeDetails updates the row whose FeeID is shown.
-        Dim blnSure As Boolean = AppData.DataAccess.IsAuthenticated
-
-        If blnSure Then
+        If AppData.DataAccess.IsNewRecord Then
 
             Call NewFeeDetails()
 

@@ -20,10 +20,10 @@ Public Class frmLogin
         DataAccess.Reader = DataAccess.Command.ExecuteReader()
 
         ' A row comes back only for a matching pair.
-        DataAccess.IsAuthenticated = DataAccess.Reader.Read()
+        Dim signedIn As Boolean = DataAccess.Reader.Read()
         DataAccess.Reader.Close()
         DataAccess.Connection.Close()
-        If DataAccess.IsAuthenticated Then
+        If signedIn Then
             DataAccess.UserName = txtLoginName.Text
             DataAccess.Password = txtPassword.Text
             Me.Hide()

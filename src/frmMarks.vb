@@ -6,9 +6,8 @@ Partial Public Class frmMarks
     End Sub
 
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
-        ' IsAuthenticated serves as the mode flag for Save here: True makes Save insert a new
-        ' mark, False makes it update the current one.
-        AppData.DataAccess.IsAuthenticated = True
+        ' True makes Save insert a new mark, False makes it update the current one.
+        AppData.DataAccess.IsNewRecord = True
         Call formatbtnDisable()
         Call dataTextBoxEnable()
         ' This runs after the boxes are enabled and removes their bindings, so typing a new mark
@@ -20,7 +19,7 @@ Partial Public Class frmMarks
     Private Sub btnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEdit.Click
         ' False sends the next Save to UpdateMark. The bindings stay, so the boxes keep showing
         ' the selected row, and its MarkID is what gets updated.
-        AppData.DataAccess.IsAuthenticated = False
+        AppData.DataAccess.IsNewRecord = False
         Call formatbtnDisable()
         Call dataTextBoxEnable()
         txtCourseID.Focus()
@@ -43,7 +42,7 @@ Partial Public Class frmMarks
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         ' This depends on Add or Edit having set the flag.
-        If AppData.DataAccess.IsAuthenticated = True Then
+        If AppData.DataAccess.IsNewRecord = True Then
             Call addMark()
         Else
             Call UpdateMark()

@@ -9,7 +9,7 @@ Public Class frmSchool
 
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
         ' As on the sibling screens, the flag tells Save to insert (True) or update (False).
-        AppData.DataAccess.IsAuthenticated = True
+        AppData.DataAccess.IsNewRecord = True
         Call EntryMode()
         Call EnableTextBoxes()
         Call ClearFields()
@@ -17,7 +17,7 @@ Public Class frmSchool
     End Sub
 
     Private Sub btnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEdit.Click
-        AppData.DataAccess.IsAuthenticated = False
+        AppData.DataAccess.IsNewRecord = False
         Call EntryMode()
         Call EnableTextBoxes()
         txtSchoolName.Focus()
@@ -40,7 +40,7 @@ Public Class frmSchool
     End Sub
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
-        If AppData.DataAccess.IsAuthenticated = True Then
+        If AppData.DataAccess.IsNewRecord = True Then
             Call InsertRecord()
         Else
             Call UpdateRecord()

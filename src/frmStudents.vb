@@ -27,7 +27,7 @@ Partial Public Class frmStudents
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
         ' This flag decides which branch btnSave_Click takes, so it must be set before any save.
         ' Add sets it True and Edit sets it False.
-        DataAccess.IsAuthenticated = True
+        DataAccess.IsNewRecord = True
         SetButtonStates()
         RunEntryStep(Me)
         ClearFields()
@@ -36,7 +36,7 @@ Partial Public Class frmStudents
 
     Private Sub btnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEdit.Click
         ' With the flag False, the next save runs RunUpdateStep instead of RunInsertStep.
-        DataAccess.IsAuthenticated = False
+        DataAccess.IsNewRecord = False
         SetButtonStates()
         EnableEntryFields()
         txtFirstName.Focus()
@@ -58,11 +58,9 @@ Partial Public Class frmStudents
     End Sub
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
-        Dim choose As Boolean
         ' The save path depends only on this flag. Any other code that changes
-        ' DataAccess.IsAuthenticated between load or add and save changes which step runs.
-        choose = DataAccess.IsAuthenticated
-        If choose Then
+        ' DataAccess.IsNewRecord between add or edit and save changes which step runs.
+        If DataAccess.IsNewRecord Then
             RunInsertStep(Me)
         Else
             RunUpdateStep(Me)

@@ -10,7 +10,7 @@ Public Class frmTeacher
 
     Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
         '//set boolean value for checking if action is permitted //
-        DataAccess.IsAuthenticated = True
+        DataAccess.IsNewRecord = True
         '//Enable and Disable Control //
         ebtn()
         txtB()
@@ -21,7 +21,7 @@ Public Class frmTeacher
 
     Private Sub btnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEdit.Click
         '//set boolean value for checking if action is permitted
-        DataAccess.IsAuthenticated = False
+        DataAccess.IsNewRecord = False
         ebtn()
         txtB()
         txtTeacherName.Focus()
@@ -44,9 +44,9 @@ Public Class frmTeacher
     End Sub
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
-        ' Add sets IsAuthenticated to True and Edit sets it to False; Save reads it only to choose
+        ' Add sets IsNewRecord to True and Edit sets it to False; Save reads it only to choose
         ' insert or update, so any new path to Save must set it first.
-        If DataAccess.IsAuthenticated = True Then
+        If DataAccess.IsNewRecord = True Then
             TeacherInserted()
         Else
             TeacherUpdated()

@@ -12,7 +12,7 @@ Module DataAccess
     Public Command As SqlClient.SqlCommand
     Public Reader As SqlClient.SqlDataReader
     Public Adapter As SqlClient.SqlDataAdapter
-    Public IsAuthenticated As Boolean
+    Public IsNewRecord As Boolean
     Public RowIndex As Integer
     ''' <summary>
     ''' Created up front, so code reading CurrentItem before any selection gets an object, not
