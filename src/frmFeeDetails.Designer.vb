@@ -45,7 +45,7 @@ Partial Class frmFeeDetails
         Me.AmountPaidDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.AmountLeftDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
         Me.PaymentDateDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
-        Me.DsFee1 = New FeeDataSet()
+        Me.DsFee1 = New dsFee()
         Me.GroupBox1 = New System.Windows.Forms.GroupBox()
         Me.txtStudentName = New System.Windows.Forms.TextBox()
         Me.lblStudentID = New System.Windows.Forms.Label()
@@ -585,7 +585,7 @@ Partial Class frmFeeDetails
     Friend WithEvents txtTerm As System.Windows.Forms.TextBox
     Friend WithEvents txtFormName As System.Windows.Forms.TextBox
     Friend WithEvents lblFeeID As System.Windows.Forms.Label
-    Friend WithEvents DsFee1 As FeeDataSet
+    Friend WithEvents DsFee1 As dsFee
     Friend WithEvents lblStudentID As System.Windows.Forms.Label
     Friend WithEvents FeeIDDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn
     Friend WithEvents StudentIDDataGridViewTextBoxColumn As System.Windows.Forms.DataGridViewTextBoxColumn

@@ -87,7 +87,7 @@ Public Class frmFeeDetails
         ' Nothing can be entered after Clear, so there is nothing to save.
         btnSave.Enabled = False
 
-        ' The grid stays empty until Load or Cancel assigns FeeTable again. EntryMode leaves Load
+        ' The grid stays empty until Load or Cancel assigns tblFee again. EntryMode leaves Load
         ' enabled for this.
         grdFee.DataSource = Nothing
 
@@ -204,10 +204,10 @@ Public Class frmFeeDetails
         AppData.DataAccess.Adapter = New SqlDataAdapter(AppData.DataAccess.Command)
         ' Clearing first stops a reload from adding rows a second time or keeping rows already
         ' removed in the database.
-        DsFee1.FeeTable.Clear()
-        AppData.DataAccess.Adapter.Fill(DsFee1.FeeTable)
+        DsFee1.tblFee.Clear()
+        AppData.DataAccess.Adapter.Fill(DsFee1.tblFee)
         AppData.DataAccess.Connection.Close()
-        grdFee.DataSource = DsFee1.FeeTable
+        grdFee.DataSource = DsFee1.tblFee
 
     End Sub
 
@@ -221,28 +221,28 @@ Public Class frmFeeDetails
         AppData.DataAccess.Command.CommandType = CommandType.StoredProcedure
 
         AppData.DataAccess.Adapter = New SqlDataAdapter(AppData.DataAccess.Command)
-        ' FeeTable is filled again with the same procedure as LoadFees, so the bindings below
+        ' tblFee is filled again with the same procedure as LoadFees, so the bindings below
         ' refer to freshly loaded rows.
-        DsFee1.FeeTable.Clear()
-        AppData.DataAccess.Adapter.Fill(DsFee1.FeeTable)
+        DsFee1.tblFee.Clear()
+        AppData.DataAccess.Adapter.Fill(DsFee1.tblFee)
         AppData.DataAccess.Connection.Close()
-        grdFee.DataSource = DsFee1.FeeTable
+        grdFee.DataSource = DsFee1.tblFee
 
         ' A control cannot take a second binding on the same property, so the old bindings are
         ' cleared before new ones are added.
         Call ClearFields()
 
-        ' Each control follows the current row of FeeTable, which is the row selected in the grid.
-        lblFeeID.DataBindings.Add("Text", DsFee1.FeeTable, "FeeID")
-        lblStudentID.DataBindings.Add("Text", DsFee1.FeeTable, "StudentID")
-        txtStudentName.DataBindings.Add("Text", DsFee1.FeeTable, "StudentName")
-        txtFormName.DataBindings.Add("Text", DsFee1.FeeTable, "FormName")
-        txtTerm.DataBindings.Add("Text", DsFee1.FeeTable, "Term")
-        txtCourseID.DataBindings.Add("Text", DsFee1.FeeTable, "CourseID")
-        txtSchoolFeePerTerm.DataBindings.Add("Text", DsFee1.FeeTable, "SchoolFeePerTerm")
-        txtAmountPaid.DataBindings.Add("Text", DsFee1.FeeTable, "AmountPaid")
-        lblAmountLeft.DataBindings.Add("Text", DsFee1.FeeTable, "AmountLeft")
-        dtpPaymentDate.DataBindings.Add("Value", DsFee1.FeeTable, "PaymentDate", True)
+        ' Each control follows the current row of tblFee, which is the row selected in the grid.
+        lblFeeID.DataBindings.Add("Text", DsFee1.tblFee, "FeeID")
+        lblStudentID.DataBindings.Add("Text", DsFee1.tblFee, "StudentID")
+        txtStudentName.DataBindings.Add("Text", DsFee1.tblFee, "StudentName")
+        txtFormName.DataBindings.Add("Text", DsFee1.tblFee, "FormName")
+        txtTerm.DataBindings.Add("Text", DsFee1.tblFee, "Term")
+        txtCourseID.DataBindings.Add("Text", DsFee1.tblFee, "CourseID")
+        txtSchoolFeePerTerm.DataBindings.Add("Text", DsFee1.tblFee, "SchoolFeePerTerm")
+        txtAmountPaid.DataBindings.Add("Text", DsFee1.tblFee, "AmountPaid")
+        lblAmountLeft.DataBindings.Add("Text", DsFee1.tblFee, "AmountLeft")
+        dtpPaymentDate.DataBindings.Add("Value", DsFee1.tblFee, "PaymentDate", True)
 
     End Sub
 
@@ -281,7 +281,7 @@ Public Class frmFeeDetails
             MessageBox.Show("Fee details saved successfully", Application.ProductName)
             Call BrowseMode()
             Call DisableTextBoxes()
-            ' BindFields fills FeeTable again and makes the field bindings that Add cleared.
+            ' BindFields fills tblFee again and makes the field bindings that Add cleared.
             Call BindFields()
         Else
             MessageBox.Show("Record not updated successfully", Application.ProductName)

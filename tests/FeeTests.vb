@@ -29,7 +29,7 @@ Public Class FeeTests
             form.dtpPaymentDate.Value = New Date(2026, 9, 1)
             form.btnSave.PerformClick()
             Assert.Equal("Fee details saved successfully", Messages.Last())
-            Dim row As DataRow = form.DsFee1.FeeTable.Rows.Cast(Of DataRow)().Single(Function(r) CStr(r("StudentName")) = "Ada Lovelace")
+            Dim row As DataRow = form.DsFee1.tblFee.Rows.Cast(Of DataRow)().Single(Function(r) CStr(r("StudentName")) = "Ada Lovelace")
             Assert.Equal(1000.5D, CDec(row("AmountLeft")))
             Dim feeId As Integer = CInt(row("FeeID"))
 

@@ -237,7 +237,7 @@ Namespace dsFeeTableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, true)>  _
-        Public Overloads Overridable Function Fill(ByVal dataTable As FeeDataSet.tblFeeDataTable) As Integer
+        Public Overloads Overridable Function Fill(ByVal dataTable As dsFee.tblFeeDataTable) As Integer
             Me.Adapter.SelectCommand = Me.CommandCollection(0)
             If (Me.ClearBeforeFill = true) Then
                 dataTable.Clear
@@ -250,9 +250,9 @@ Namespace dsFeeTableAdapters
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], true)>  _
-        Public Overloads Overridable Function GetData() As FeeDataSet.tblFeeDataTable
+        Public Overloads Overridable Function GetData() As dsFee.tblFeeDataTable
             Me.Adapter.SelectCommand = Me.CommandCollection(0)
-            Dim dataTable As FeeDataSet.tblFeeDataTable = New FeeDataSet.tblFeeDataTable()
+            Dim dataTable As dsFee.tblFeeDataTable = New dsFee.tblFeeDataTable()
             Me.Adapter.Fill(dataTable)
             Return dataTable
         End Function
@@ -260,14 +260,14 @@ Namespace dsFeeTableAdapters
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
-        Public Overloads Overridable Function Update(ByVal dataTable As FeeDataSet.tblFeeDataTable) As Integer
+        Public Overloads Overridable Function Update(ByVal dataTable As dsFee.tblFeeDataTable) As Integer
             Return Me.Adapter.Update(dataTable)
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0"),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
-        Public Overloads Overridable Function Update(ByVal dataSet As FeeDataSet) As Integer
+        Public Overloads Overridable Function Update(ByVal dataSet As dsFee) As Integer
             Return Me.Adapter.Update(dataSet, "tblFee")
         End Function
         
