@@ -195,7 +195,7 @@ Partial Public Class dsStudent
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")> _
-    Private Function ShouldSerializeStudent() As Boolean
+    Private Function ShouldSerializetblStudent() As Boolean
         Return False
     End Function
     

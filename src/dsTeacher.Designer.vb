@@ -15,7 +15,7 @@ Partial Public Class dsTeacher
     
     Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode
     
-    Private mM7NyKGCrA As tblTeacherDataTable
+    Private tblTeacherTable As tblTeacherDataTable
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
@@ -35,7 +35,7 @@ Partial Public Class dsTeacher
      Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
     Public ReadOnly Property tblTeacher() As tblTeacherDataTable
         Get
-            Return Me.mM7NyKGCrA
+            Return Me.tblTeacherTable
         End Get
     End Property
     
@@ -141,10 +141,10 @@ Partial Public Class dsTeacher
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
     Friend Sub InitTableVars(ByVal initTable As Boolean)
-        Me.mM7NyKGCrA = CType(MyBase.Tables("tblTeacher"),tblTeacherDataTable)
+        Me.tblTeacherTable = CType(MyBase.Tables("tblTeacher"),tblTeacherDataTable)
         If (initTable = true) Then
-            If (Not (Me.mM7NyKGCrA) Is Nothing) Then
-                Me.mM7NyKGCrA.InitColumns
+            If (Not (Me.tblTeacherTable) Is Nothing) Then
+                Me.tblTeacherTable.InitColumns
             End If
         End If
     End Sub
@@ -157,13 +157,13 @@ Partial Public Class dsTeacher
         Me.Namespace = "http://tempuri.org/dsTeacher.xsd"
         Me.EnforceConstraints = true
         Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
-        Me.mM7NyKGCrA = New tblTeacherDataTable()
-        MyBase.Tables.Add(Me.mM7NyKGCrA)
+        Me.tblTeacherTable = New tblTeacherDataTable()
+        MyBase.Tables.Add(Me.tblTeacherTable)
     End Sub
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
      Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-    Private Function ShouldSerializeNothing() As Boolean
+    Private Function ShouldSerializetblTeacher() As Boolean
         Return false
     End Function
     
@@ -237,13 +237,13 @@ Partial Public Class dsTeacher
         
         Private _action As Global.System.Data.DataRowAction
         
-        Private P9uNBUuwQB As tblTeacherRow
+        Private _row As tblTeacherRow
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub New(ByVal row As tblTeacherRow, ByVal action As Global.System.Data.DataRowAction)
             MyBase.New
-            Me.P9uNBUuwQB = row
+            Me._row = row
             Me._action = action
         End Sub
         
@@ -251,7 +251,7 @@ Partial Public Class dsTeacher
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public ReadOnly Property Row() As tblTeacherRow
             Get
-                Return Me.P9uNBUuwQB
+                Return Me._row
             End Get
         End Property
         
