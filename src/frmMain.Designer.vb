@@ -214,7 +214,7 @@ Partial Class frmMain
         Me.MenuPanel.Size = New System.Drawing.Size(210, 494)
         Me.MenuPanel.TabIndex = 10
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
-        Me.BackgroundImage = CType(ImageAssets.LocalizedResources.LoadBitmap(), System.Drawing.Image)
+        Me.BackgroundImage = ImageAssets.LocalizedResources.LoadBitmap
         Me.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.ClientSize = New System.Drawing.Size(867, 525)
         Me.ControlBox = False

@@ -1,4 +1,3 @@
-Imports SMS
 Namespace Global.AppData
 ''' <summary>
 ''' Module members are shared by the whole application.

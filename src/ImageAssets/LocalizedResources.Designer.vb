@@ -1,4 +1,3 @@
-Imports SMS
 Namespace Global.ImageAssets
 <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Resources.Tools.StronglyTypedResourceBuilder", "4.0.0.0"), _
  Global.System.Diagnostics.DebuggerNonUserCodeAttribute(), _
@@ -10,7 +9,7 @@ Friend Module LocalizedResources
     Private resourceCulture As Global.System.Globalization.CultureInfo
 
     <Global.System.ComponentModel.EditorBrowsableAttribute(Global.System.ComponentModel.EditorBrowsableState.Advanced)> _
-    Friend ReadOnly Property ResourceStore() As Global.System.Resources.ResourceManager
+    Friend ReadOnly Property ResourceManager() As Global.System.Resources.ResourceManager
         Get
             If ReferenceEquals(resourceMan, Nothing) Then
                 Dim temp As Global.System.Resources.ResourceManager = New Global.System.Resources.ResourceManager(ResourceStrings.ResourceStrings.fZh1ZVmdD2(254658), GetType(LocalizedResources).Assembly)
@@ -32,7 +31,7 @@ Friend Module LocalizedResources
 
     Friend ReadOnly Property LoadBitmap() As System.Drawing.Bitmap
         Get
-            Return CType(ResourceStore.GetObject(ResourceStrings.ResourceStrings.fZh1ZVmdD2(254688), resourceCulture), System.Drawing.Bitmap)
+            Return CType(ResourceManager.GetObject(ResourceStrings.ResourceStrings.fZh1ZVmdD2(254688), resourceCulture), System.Drawing.Bitmap)
         End Get
     End Property
 End Module
